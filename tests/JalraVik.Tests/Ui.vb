@@ -19,18 +19,20 @@ Friend Module Ui
         Reply = DialogResult.OK
         Dim worker As New Thread(
             Sub()
-                Dim answerer As New Windows.Forms.Timer With {.Interval = 50}
-                AddHandler answerer.Tick, AddressOf AnswerMessageBoxes
-                answerer.Start()
                 Try
-                    body()
+                    Dim answerer As New Windows.Forms.Timer With {.Interval = 50}
+                    AddHandler answerer.Tick, AddressOf AnswerMessageBoxes
+                    answerer.Start()
+                    Try
+                        body()
+                    Finally
+                        answerer.Stop()
+                        For Each open In Application.OpenForms.Cast(Of Form).ToList()
+                            open.Dispose()
+                        Next
+                    End Try
                 Catch ex As Exception
                     failure = ex
-                Finally
-                    answerer.Stop()
-                    For Each open In Application.OpenForms.Cast(Of Form).ToList()
-                        open.Dispose()
-                    Next
                 End Try
             End Sub)
         worker.SetApartmentState(ApartmentState.STA)
@@ -46,6 +48,17 @@ Friend Module Ui
                 open.DialogResult = Reply
             End If
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Login OK and licence Accept, as a user gives them. The demo end check then closes the main
+    ''' window and the login; what the program does next starts from the state they leave.
+    ''' </summary>
+    Sub PassTheLicence()
+        JalraVik.My.Forms.DRADEREX_BiosLogin.Show()
+        Click(JalraVik.My.Forms.DRADEREX_BiosLogin, "DRADEREX_LogInOKBtn")
+        Click(JalraVik.My.Forms.DRADEREX_BiosLicense, "DRADEREX_BiosWINLicenseAcceptBtn")
+        Messages.Clear()
     End Sub
 
     ''' <summary>A control of the window, by the name the designer gives it.</summary>
