@@ -32,7 +32,7 @@ Public Class DRADEREX_BiosDataEntr
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles DRADEREX_BiosDataOK.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Select Case DRADEREX_BiosWIN.FrstBioYN
-            Case Is = False
+            Case Is = 0
                 DRADEREX_BiosWIN.IntrpName1 = DRADEREX_BiosUserNmeInput1.Text
                 SeparateDate()
                 ' Going through ToShortDateString drops the picker's time of day.
@@ -40,33 +40,33 @@ Public Class DRADEREX_BiosDataEntr
                 DRADEREX_BiosWIN.WriteBiosData = DRADEREX_BiosWIN.IntrpName1 & ",  DOB:    " & CStr(DRADEREX_BiosWIN.BiosDOB1)
                 DRADEREX_SnglBios.DRADEREX_BiosSDDOB1.Text = CStr(DRADEREX_BiosWIN.BiosDOB1)
                 ' From now on OK takes the second-profile branch.
-                DRADEREX_BiosWIN.FrstBioYN = True
-            Case Is = True
-                ' The second profile is stored only while BiosData2 and SecndBioYN are both False;
+                DRADEREX_BiosWIN.FrstBioYN = 1
+            Case Is = 1
+                ' The second profile is stored only while BiosData2 and SecndBioYN are both 0;
                 ' otherwise nothing is saved but the date form still opens.
                 Select Case DRADEREX_BiosWIN.BiosData2
-                    Case Is = False
+                    Case Is = 0
                         Select Case DRADEREX_BiosWIN.SecndBioYN
-                            Case Is = False
+                            Case Is = 0
                                 DRADEREX_BiosWIN.IntrpName2 = DRADEREX_BiosUserNmeInput1.Text
                                 DRADEREX_BiosNameEnter2.SeparateDate2()
                                 DRADEREX_BiosWIN.BiosDOB2 = CDate(BiosDOBPicker1.Value.ToString)
                                 DRADEREX_BiosWIN.WriteBiosData = DRADEREX_BiosWIN.IntrpName2 & ",  DOB:   " & CStr(DRADEREX_BiosWIN.BiosDOB2.ToShortDateString)
-                                ' Once True, Load shows the demo limit message on every later
+                                ' Once 1, Load shows the demo limit message on every later
                                 ' open.
-                                DRADEREX_BiosWIN.BiosData2 = True
-                                DRADEREX_BiosWIN.SecndBioYN = True
+                                DRADEREX_BiosWIN.BiosData2 = 1
+                                DRADEREX_BiosWIN.SecndBioYN = 1
                         End Select
                 End Select
         End Select
         DRADEREX_BiosWIN.BiosFrwrdYN = False
-        ' When False the date form is prepared through GETLIVEDAYS and ShowWhichBios rather than
+        ' When 0 the date form is prepared through GETLIVEDAYS and ShowWhichBios rather than
         ' shown directly.
         Select Case DRADEREX_BiosWIN.BiosIntrpDateYN
-            Case Is = False
+            Case Is = 0
                 DRADEREX_BiosIntrpDateFrm.GETLIVEDAYS()
                 DRADEREX_BiosIntrpDateFrm.ShowWhichBios()
-            Case Is = True
+            Case Is = 1
                 DRADEREX_BiosIntrpDateFrm.Show()
         End Select
         Me.Close()
@@ -132,7 +132,7 @@ Public Class DRADEREX_BiosDataEntr
     Private Sub DRADEREX_BiosDataEntr_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Loading carries on after the message, so this dialog still opens.
         Select Case DRADEREX_BiosWIN.BiosData2
-            Case Is = True
+            Case Is = 1
                 MessageBox.Show(" You are not allowed to enter any more names into this demonstration preogram. You can go to biorhythm-demo.example for more information. Thank you for using this DRADEREX_BiosPro demonstration program.")
                 DRADEREX_BiosWIN.Show()
         End Select
