@@ -47,7 +47,9 @@ Public Class DRADEREX_BiosFrwrd
                 DRADEREX_DblYrlyBios.Show()
         End Select
         ' This pass-through window exists only to trigger the reopen, so it closes itself once the
-        ' chart is shown.
+        ' chart is shown. Back to Normal first: Mono's Show still sets a minimized window's state
+        ' once Load returns, and a closed window has no handle left for it.
+        WindowState = FormWindowState.Normal
         Close()
     End Sub
 

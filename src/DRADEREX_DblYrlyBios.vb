@@ -396,6 +396,8 @@ Public Class DRADEREX_DblYrlyBios
         GETLIVEDYMnths1()
         GETLIVEDYMnths2()
         CalcDYPEIMnths2()
+        ' Mono docks nothing to Fill on an AutoSize form, so the box starts at the window's size.
+        DRADEREX_DblYrlyBioPicWIN.Size = ClientSize
         DRADEREX_DblYrlyBioPicWIN.Dock = DockStyle.Fill
         DRADEREX_DblYrlyBioMain()
     End Sub

@@ -528,6 +528,7 @@ Public Class DRADEREX_SnglBios
                 '//'  Tell the User the bio is in the past.
                 DRADEREX_BiosWIN.BiosFrwrdYNMssge()
             Case 1
+                DRADEREX_BiosWIN.DRADEREX_BiosFrwrd = 1
                 DRADEREX_BiosFrwrd.Show()
                 Me.Close()
         End Select

@@ -328,6 +328,8 @@ Public Class DRADEREX_SnglYrlyBios
 
         ' The picture box is added after the designer controls, so it lies behind them while
         ' filling the form.
+        ' Mono docks nothing to Fill on an AutoSize form, so the box starts at the window's size.
+        DRADEREX_SnglYrlyBiosPicWIN.Size = ClientSize
         DRADEREX_SnglYrlyBiosPicWIN.Dock = DockStyle.Fill
         DRADEREX_SnglYrlyBiosMain()
     End Sub

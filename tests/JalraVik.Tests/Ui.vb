@@ -72,6 +72,12 @@ Friend Module Ui
             Invoke(Part(Of Control)(window, name), {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Lets the window paint, as it does once the program is idle.</summary>
+    Sub Paint(window As Form)
+        window.Refresh()
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>The windows the program has open and shown, by name.</summary>
     Function Shown() As List(Of String)
         Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible).Select(Function(f) f.Name).ToList()
