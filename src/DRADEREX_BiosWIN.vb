@@ -105,8 +105,7 @@ Public Class DRADEREX_BiosWIN
         ' Resetting to 0 means each call counts afresh instead of adding to the previous total.
         ReadBiosData = 0 ' REALLY litterly the BASIC CORE of the biosproPC! If CORRUPTED then the program is unuasable!
         Dim BiosReader As System.IO.StreamReader =
-            New System.IO.StreamReader("http://www.starlightcyclestudios.example/astroprog/BelnoLio/" &
-                                       "DRADEREX_CelebBiosDataFile.txt")
+            New System.IO.StreamReader("DRADEREX_CelebBiosDataFile.txt")
         ' The first line is skipped, so a 5-line file gives a count of 4. An empty or one-line
         ' file gives 0.
         BiosReader.ReadLine()
@@ -148,7 +147,7 @@ Public Class DRADEREX_BiosWIN
         BiosDataFull = 10000
         ReadBiosData = 0
         If System.IO.File.Exists(
-            "http://www.starlightcyclestudios.example/astroprog/BelnoLio/DRADEREX_CelebBiosDataFile.txt") Then
+            "DRADEREX_CelebBiosDataFile.txt") Then
             ReadAstroBiosFile()
 
             Select Case ReadBiosData
