@@ -3,34 +3,17 @@ Imports JalraVik.My
 ''' <summary>Jobs 7 and 10 to 16: public figures, the chart picker, the four charts and the pass-through.</summary>
 Public Class ChartTests
 
-    ''' <summary>Main window File names, then a name from the public figures list.</summary>
-    Private Shared Sub PickPublicFigure(line As String)
-        Ui.Click(Forms.DRADEREX_BiosWIN, "DRADEREX_FileNmesBtn")
-        Dim list = Forms.BiosPublicFiguresList
-        Ui.Part(Of ComboBox)(list, "CelebNamesDropList").SelectedItem = line
-        Ui.Click(list, "CelebChoiceBtn")
-    End Sub
-
-    ''' <summary>CHRIS ROCK from the public figures, then the start date 1/25/2024: the chart picker.</summary>
-    Private Shared Sub PickChrisRock()
-        Ui.PassTheLicence()
-        PickPublicFigure("CHRIS ROCK,  DOB:    2/7/1965")
-        Dim startDate = Forms.DRADEREX_BiosIntrpDateFrm
-        startDate.DRADEREXBiosIntrpStartDate.Value = #1/25/2024#
-        Ui.Click(startDate, "DRADEREX_BiosIntrpDateOK_Bttn")
-    End Sub
-
     ''' <summary>A double chart from the picker: it asks for person two first, CLARENCE THOMAS.</summary>
     Private Shared Sub PickDoubleChart(button As String)
-        PickChrisRock()
+        Flows.PickChrisRock()
         Ui.Click(Forms.DRADEREX_PickBios, button)
-        PickPublicFigure("CLARENCE THOMAS,  DOB:    6/23/1948")
+        Flows.PickPublicFigure("CLARENCE THOMAS,  DOB:    6/23/1948")
     End Sub
 
     <Fact>
     Public Sub SingleDailyForwardShowsTheNextEightyDaysAndBackTheEightyBefore()
         Ui.Run(Sub()
-                   PickChrisRock()
+                   Flows.PickChrisRock()
                    Ui.Click(Forms.DRADEREX_PickBios, "SnglDlyBiosBtn")
                    Ui.Paint(Forms.DRADEREX_SnglBios)
                    Ui.Click(Forms.DRADEREX_SnglBios, "FrwrdBtnSnglDay")
@@ -61,12 +44,13 @@ Public Class ChartTests
     <Fact>
     Public Sub SingleYearlyFillsItsWindowAndMovesBySevenYears()
         Ui.Run(Sub()
-                   PickChrisRock()
+                   Flows.PickChrisRock()
                    Ui.Click(Forms.DRADEREX_PickBios, "SnglYrlyBiosBtn")
                    Dim chart = Forms.DRADEREX_SnglYrlyBios
                    Assert.Equal(2021, chart.SYChrtYear)
                    Assert.Equal(chart.ClientSize, chart.DRADEREX_SnglYrlyBiosPicWIN.Size)
                    Ui.Paint(chart)
+                   Assert.Equal(2028, DRADEREX_BiosWIN.ChrtYear)
                    Ui.Click(chart, "FrwrdBtnSnglYr")
                    Assert.Equal(2028, Forms.DRADEREX_SnglYrlyBios.SYChrtYear)
                    Ui.Paint(Forms.DRADEREX_SnglYrlyBios)
@@ -88,6 +72,140 @@ Public Class ChartTests
                    Ui.Paint(Forms.DRADEREX_DblYrlyBios)
                    Ui.Click(Forms.DRADEREX_DblYrlyBios, "BackBtnDblYr")
                    Assert.Equal(2021, Forms.DRADEREX_DblYrlyBios.DYYear1)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PublicFiguresPickPersonOneThenPersonTwoAndCancelReturnsToTheMainWindow()
+        Ui.Run(Sub()
+                   Flows.PickChrisRock()
+                   Assert.Equal(#2/7/1965#, DRADEREX_BiosWIN.BiosDOB1)
+                   Assert.Equal({2, 7, 1965}, {DRADEREX_BiosWIN.MONTH1, DRADEREX_BiosWIN.DAY1, DRADEREX_BiosWIN.YEAR1})
+                   Flows.PickPublicFigure("CLARENCE THOMAS,  DOB:    6/23/1948")
+                   Assert.Equal("CLARENCE THOMAS,  DOB:    6/23/1948", DRADEREX_BiosWIN.IntrpName2)
+                   Assert.Equal(#6/23/1948#, DRADEREX_BiosWIN.BiosDOB2)
+                   Assert.Equal(1, DRADEREX_BiosWIN.SecndBioYN)
+                   Assert.Equal({"DRADEREX_PickBios"}, Ui.Shown())
+                   Ui.Click(Forms.DRADEREX_BiosWIN, "DRADEREX_FileNmesBtn")
+                   Ui.Click(Forms.BiosPublicFiguresList, "CelebNamesCancelBtn")
+                   Assert.DoesNotContain("BiosPublicFiguresList", Ui.Shown())
+                   Assert.Contains(" The demonstartion use", Ui.Messages.Single())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PickerOpensEachChartAndSendsADoubleChartToTheMainWindowForPersonTwo()
+        Ui.Run(Sub()
+                   Flows.PickChrisRock()
+                   Ui.Click(Forms.DRADEREX_PickBios, "SnglDlyBiosBtn")
+                   Assert.Equal({"DRADEREX_SnglBios"}, Ui.Shown())
+                   Ui.Click(Forms.DRADEREX_SnglBios, "DRADEREX_SnglBiosOK")
+                   Ui.Click(Forms.DRADEREX_PickBios, "SnglYrlyBiosBtn")
+                   Assert.Equal({"DRADEREX_SnglYrlyBios"}, Ui.Shown())
+                   Ui.Click(Forms.DRADEREX_SnglYrlyBios, "DRADEREX_SnglYrlyClose")
+                   Assert.Equal({"DRADEREX_PickBios"}, Ui.Shown())
+                   Ui.Messages.Clear()
+                   Ui.Click(Forms.DRADEREX_PickBios, "DblYrlyBiosBtn")
+                   Assert.Empty(Ui.Shown())
+                   Assert.Contains(" The demonstartion use", Ui.Messages.Single())
+                   Assert.Equal(4, DRADEREX_BiosWIN.Bios2Type)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PickerOkClearsTheNamesAndChooseNewNamesOpensWhichNames()
+        Ui.Run(Sub()
+                   Flows.EnterAliceAndBob()
+                   Ui.Click(Forms.DRADEREX_PickBios, "DRADEREX_BiosNewNmesYN")
+                   Dim which = Forms.DRADEREX_BiosWhichNmes
+                   Assert.Equal({"ALICE", "BOB"}, {Ui.Text(which, "DRADEREX_BiosReplace1Btn"), Ui.Text(which, "DRADEREX_BiosReplace2Btn")})
+                   Ui.Click(which, "DRADEREX_BiosWhichNmesOKBtn")
+                   Ui.Click(Forms.DRADEREX_PickBios, "DRADEREX_PickBiosOK")
+                   Assert.Equal({0, 0}, {DRADEREX_BiosWIN.FrstBioYN, DRADEREX_BiosWIN.SecndBioYN})
+                   Assert.Equal({"", ""}, {DRADEREX_BiosWIN.IntrpName1, DRADEREX_BiosWIN.IntrpName2})
+                   Assert.Contains(" The demonstartion use", Ui.Messages.Single())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub IsLeapYearTellsEveryFourthYear()
+        Ui.Run(Sub()
+                   DRADEREX_BiosWIN.ChrtYear = 2024
+                   Assert.Equal(1, Forms.DRADEREX_PickBios.IsLeapYear())
+                   DRADEREX_BiosWIN.ChrtYear = 2023
+                   Assert.Equal(0, Forms.DRADEREX_PickBios.IsLeapYear())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WhichNamesSwitchesThenReplacesNameTwoThenNameOne()
+        Ui.Run(Sub()
+                   Flows.EnterAliceAndBob()
+                   Ui.Click(Forms.DRADEREX_PickBios, "DRADEREX_BiosNewNmesYN")
+                   Ui.Click(Forms.DRADEREX_BiosWhichNmes, "NamesSwitchr")
+                   Assert.Equal({"BOB", "ALICE"}, {DRADEREX_BiosWIN.IntrpName1, DRADEREX_BiosWIN.IntrpName2})
+                   Assert.Equal({#1/2/1985#, #6/15/1990#}, {DRADEREX_BiosWIN.BiosDOB1, DRADEREX_BiosWIN.BiosDOB2})
+                   Assert.Equal({"DRADEREX_PickBios"}, Ui.Shown())
+                   Ui.Click(Forms.DRADEREX_PickBios, "DRADEREX_BiosNewNmesYN")
+                   Ui.Click(Forms.DRADEREX_BiosWhichNmes, "DRADEREX_BiosReplace2Btn")
+                   Assert.Equal({0, 0}, {DRADEREX_BiosWIN.BiosData2, DRADEREX_BiosWIN.SecndBioYN})
+                   Assert.Equal("", DRADEREX_BiosWIN.IntrpName2)
+                   Forms.DRADEREX_BiosWhichNmes.Show()
+                   Ui.Click(Forms.DRADEREX_BiosWhichNmes, "DRADEREX_BiosReplace1Btn")
+                   Assert.Equal(0, DRADEREX_BiosWIN.FrstBioYN)
+                   Assert.Equal("", DRADEREX_BiosWIN.IntrpName1)
+                   Ui.Click(Forms.DRADEREX_BiosWIN, "DRADEREX_NewNmeBtn")
+                   Assert.True(Forms.DRADEREX_BiosDataEntr.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SingleDailyStoresItsEightiethDayAndNewDateReopensItOnCancel()
+        Ui.Run(Sub()
+                   Flows.PickChrisRock()
+                   Ui.Click(Forms.DRADEREX_PickBios, "SnglDlyBiosBtn")
+                   Ui.Paint(Forms.DRADEREX_SnglBios)
+                   Assert.Equal(#4/14/2024#, DRADEREX_BiosWIN.IntrpDate1)
+                   Ui.Click(Forms.DRADEREX_SnglBios, "DRADEREX_SDBioOthrDateBtn")
+                   Assert.Equal({"DRADEREX_BiosIntrpDateFrm"}, Ui.Shown())
+                   Ui.Click(Forms.DRADEREX_BiosIntrpDateFrm, "IntrpDateCancel_Bttn")
+                   Assert.Equal({"DRADEREX_SnglBios"}, Ui.Shown())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SingleDailyForwardOnATypedNameOnlyExplains()
+        Ui.Run(Sub()
+                   Flows.PassTheLicence()
+                   Flows.EnterPersonOne("ALICE", #6/15/1990#)
+                   Flows.ChooseStartDate(#3/10/2020#)
+                   Ui.Click(Forms.DRADEREX_PickBios, "SnglDlyBiosBtn")
+                   Ui.Messages.Clear()
+                   Ui.Click(Forms.DRADEREX_SnglBios, "FrwrdBtnSnglDay")
+                   Assert.StartsWith("    In this demonstration Biorhythms program the actions of this button", Ui.Messages.Single())
+                   Assert.Equal({"DRADEREX_SnglBios"}, Ui.Shown())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleDailyShowsTheCompatibilityPercents()
+        Ui.Run(Sub()
+                   Flows.EnterAliceAndBob()
+                   Ui.Click(Forms.DRADEREX_PickBios, "DblDlyBiosBtn")
+                   Dim chart = Forms.DRADEREX_DblDlyBios
+                   Assert.Equal({"47.9%", "92.9%", "69.7%", "70.1%"},
+                                {"PDlyComboRate", "EDlyComboRate", "IDlyComboRate", "PEIDlyTotalRate"}.Select(Function(n) Ui.Text(chart, n)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleYearlyShowsTheYearlyPercents()
+        Ui.Run(Sub()
+                   Flows.EnterAliceAndBob()
+                   Ui.Click(Forms.DRADEREX_PickBios, "DblYrlyBiosBtn")
+                   Dim chart = Forms.DRADEREX_DblYrlyBios
+                   Assert.Equal({"13.1%", "64.3%", "0%", "25.8%"},
+                                {"PYrComboRate", "EYrComboRate", "IYrComboRate", "PEIYrTotalRate"}.Select(Function(n) Ui.Text(chart, n)))
                End Sub)
     End Sub
 End Class

@@ -20,7 +20,7 @@ Public Class LookupTests
     <Fact>
     Public Sub MainWindowCountsTheDataFileAndTheLookupSaysSo()
         Ui.Run(Sub()
-                   Ui.PassTheLicence()
+                   Flows.PassTheLicence()
                    Assert.Equal(92, DRADEREX_BiosWIN.ReadBiosData)
                    Assert.Equal(1, DRADEREX_BiosWIN.BiosData1)
                    Forms.ChooseNmeLookup.Show()
@@ -31,7 +31,7 @@ Public Class LookupTests
     <Fact>
     Public Sub ViewAllNamesListsEveryNameOfTheFile()
         Ui.Run(Sub()
-                   Ui.PassTheLicence()
+                   Flows.PassTheLicence()
                    Forms.ChooseNmeLookup.Show()
                    Ui.Click(Forms.ChooseNmeLookup, "ViewAllNmesBtn")
                    Dim names = IO.File.ReadAllLines("DRADEREX_CelebBiosDataFile.txt").Take(92)
@@ -43,7 +43,7 @@ Public Class LookupTests
     <Fact>
     Public Sub LookupNameListsOnlyTheNamesHoldingIt()
         Ui.Run(Sub()
-                   Ui.PassTheLicence()
+                   Flows.PassTheLicence()
                    Forms.ChooseNmeLookup.Show()
                    Ui.Click(Forms.ChooseNmeLookup, "EntrLookupNmeBtn")
                    Dim search = Forms.DRADEREX_BiosSearchNmeEntr
@@ -57,7 +57,7 @@ Public Class LookupTests
     <Fact>
     Public Sub OkOnListedNamesStoresPersonOneThenPersonTwo()
         Ui.Run(Sub()
-                   Ui.PassTheLicence()
+                   Flows.PassTheLicence()
                    ViewAllAndPick("CHRIS ROCK,  DOB:    2/7/1965")
                    Assert.Equal("CHRIS ROCK,  DOB:    2/7/1965", DRADEREX_BiosWIN.IntrpName1)
                    Assert.Equal(#2/7/1965#, DRADEREX_BiosWIN.BiosDOB1)

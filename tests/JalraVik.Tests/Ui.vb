@@ -50,20 +50,14 @@ Friend Module Ui
         Next
     End Sub
 
-    ''' <summary>
-    ''' Login OK and licence Accept, as a user gives them. The demo end check then closes the main
-    ''' window and the login; what the program does next starts from the state they leave.
-    ''' </summary>
-    Sub PassTheLicence()
-        JalraVik.My.Forms.DRADEREX_BiosLogin.Show()
-        Click(JalraVik.My.Forms.DRADEREX_BiosLogin, "DRADEREX_LogInOKBtn")
-        Click(JalraVik.My.Forms.DRADEREX_BiosLicense, "DRADEREX_BiosWINLicenseAcceptBtn")
-        Messages.Clear()
-    End Sub
-
     ''' <summary>A control of the window, by the name the designer gives it.</summary>
     Function Part(Of T As Control)(window As Form, name As String) As T
         Return CType(window.Controls.Find(name, True).Single(), T)
+    End Function
+
+    ''' <summary>The text a control of the window shows.</summary>
+    Function Text(window As Form, name As String) As String
+        Return Part(Of Control)(window, name).Text
     End Function
 
     ''' <summary>Raises the button's Click as a user's click does, shown or not.</summary>
