@@ -176,9 +176,7 @@ Public Class ChartTests
     <Fact>
     Public Sub SingleDailyForwardOnATypedNameOnlyExplains()
         Ui.Run(Sub()
-                   Flows.PassTheLicence()
-                   Flows.EnterPersonOne("ALICE", #6/15/1990#)
-                   Flows.ChooseStartDate(#3/10/2020#)
+                   Flows.EnterAlice()
                    Ui.Click(Forms.DRADEREX_PickBios, "SnglDlyBiosBtn")
                    Ui.Messages.Clear()
                    Ui.Click(Forms.DRADEREX_SnglBios, "FrwrdBtnSnglDay")

@@ -26,9 +26,7 @@ Public Class EntryTests
                    Dim main = Forms.DRADEREX_BiosWIN
                    main.Show()
                    Assert.Equal("Enter name one:", main.BiosNameFrom.Text)
-                   Flows.EnterPersonOne("ALICE", #6/15/1990#)
-                   Flows.ChooseStartDate(#3/10/2020#)
-                   Flows.EnterPersonTwo("BOB", #1/2/1985#)
+                   Flows.EnterAliceAndBob()
                    Ui.Click(Forms.DRADEREX_BiosWIN, "DRADEREX_NewNmeBtn")
                    Assert.Equal({"DRADEREX_PickBios"}, Ui.Shown())
                End Sub)
@@ -48,9 +46,7 @@ Public Class EntryTests
     <Fact>
     Public Sub StartDateOkCountsTheDaysLivedAndOpensThePicker()
         Ui.Run(Sub()
-                   Flows.PassTheLicence()
-                   Flows.EnterPersonOne("ALICE", #6/15/1990#)
-                   Flows.ChooseStartDate(#3/10/2020#)
+                   Flows.EnterAlice()
                    Assert.Equal(10861, DRADEREX_BiosWIN.LIVEDAYS)
                    Assert.Equal(#3/10/2020#, DRADEREX_BiosWIN.IntrpDate1)
                    Assert.Equal({"DRADEREX_PickBios"}, Ui.Shown())
@@ -72,9 +68,7 @@ Public Class EntryTests
     <Fact>
     Public Sub PersonTwoCancelReturnsToThePickerWithNoSecondName()
         Ui.Run(Sub()
-                   Flows.PassTheLicence()
-                   Flows.EnterPersonOne("ALICE", #6/15/1990#)
-                   Flows.ChooseStartDate(#3/10/2020#)
+                   Flows.EnterAlice()
                    Ui.Click(Forms.DRADEREX_BiosWIN, "DRADEREX_NewNmeBtn")
                    Ui.Click(Forms.DRADEREX_BiosNameEnter2, "DRADEREX_BiosDataEntr2Cancel")
                    Assert.Equal({"DRADEREX_PickBios"}, Ui.Shown())

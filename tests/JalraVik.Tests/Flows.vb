@@ -39,11 +39,16 @@ Friend Module Flows
         Ui.Click(entry, "DRADEREX_BiosDataEntr2OK")
     End Sub
 
-    ''' <summary>ALICE born 6/15/1990 from the start date 3/10/2020, and BOB born 1/2/1985: the chart picker.</summary>
-    Sub EnterAliceAndBob()
+    ''' <summary>ALICE born 6/15/1990, from the start date 3/10/2020: the chart picker.</summary>
+    Sub EnterAlice()
         PassTheLicence()
         EnterPersonOne("ALICE", #6/15/1990#)
         ChooseStartDate(#3/10/2020#)
+    End Sub
+
+    ''' <summary>ALICE as above, then BOB born 1/2/1985: the chart picker.</summary>
+    Sub EnterAliceAndBob()
+        EnterAlice()
         EnterPersonTwo("BOB", #1/2/1985#)
     End Sub
 
