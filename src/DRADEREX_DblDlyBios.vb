@@ -107,9 +107,13 @@ Public Class DRADEREX_DblDlyBios
             Next Lne
         Next WhchLne
 
-        ' Paint changes DDChrtDay, DDChrtYear, DDMONTHNM and DD10DayCountr, so each repaint
-        ' carries on from whatever values the previous paint left behind.
+        ' Paint changes DDChrtDay, DDChrtYear, DDMONTHNM and DD10DayCountr, so each paint starts
+        ' them again from the chart's start date, which Load holds in DRADEREX_BiosBackStep.
         DDChrtDayx = 25
+        DDChrtDay = DRADEREX_BiosWIN.DRADEREX_BiosBackStep.Day
+        DRADEREX_SnglBios.BiosSDMNTH = DRADEREX_BiosWIN.DRADEREX_BiosBackStep.Month
+        DDChrtYear = DRADEREX_BiosWIN.DRADEREX_BiosBackStep.Year
+        DD10DayCountr = 0
 
         DRADEREX_SnglBios.MNTHNAME()
         DDMONTHNM = DRADEREX_SnglBios.MONTHNM
@@ -451,6 +455,7 @@ D22ISet:
                 ' LIVEDAYS2 is cleared so that it is recomputed for the newly picked date.
                 DRADEREX_BiosWIN.LIVEDAYS2 = 0
                 DRADEREX_BiosIntrpDateFrm.Show()
+                Me.Close()
         End Select
     End Sub
 

@@ -39,6 +39,8 @@ Public Class DRADEREX_DblYrlyBios
         g.DrawLine(Pens.Green, 20, 84, 30, 84)
         g.DrawLine(Pens.Green, 20, 104, 30, 104)
         DYChrtDayx = 20
+        ' Paint can run many times, so the label year starts again from DYYear1 each time.
+        DYChrtYear = DYYear1
         For WhchLne = 1 To 3
             Select Case WhchLne
 
@@ -365,6 +367,7 @@ Public Class DRADEREX_DblYrlyBios
         DRADEREX_BiosWIN.DRADEREX_BiosFrwrd = 0
         DRADEREX_BiosWIN.BiosIntrpDateYN = 1
         DRADEREX_BiosIntrpDateFrm.Show()
+        Me.Close()
     End Sub
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_DblYrlyCloseBtn.Click
         DialogResult = Windows.Forms.DialogResult.Cancel

@@ -154,6 +154,12 @@ Public Class DRADEREX_SnglBios
         Next
         '//'  Print day of the month as string
         SDChrtDayx = 25
+        ' Each paint starts the labels again from the chart's start date, which Load holds in
+        ' DRADEREX_BiosBackStep.
+        SDChrtDay = DRADEREX_BiosWIN.DRADEREX_BiosBackStep.Day
+        BiosSDMNTH = DRADEREX_BiosWIN.DRADEREX_BiosBackStep.Month
+        SDChrtYear = DRADEREX_BiosWIN.DRADEREX_BiosBackStep.Year
+        SD10DayCountr = 0
         Call MNTHNAME()
         For D = 1 To 9 Step 1
             g.DrawString(SDChrtDay, New Font("Arial", 7), Brushes.Red, New PointF(SDChrtDayx, 138))

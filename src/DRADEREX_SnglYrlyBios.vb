@@ -302,6 +302,7 @@ Public Class DRADEREX_SnglYrlyBios
         DRADEREX_BiosWIN.Bios2Type = 3 : DRADEREX_BiosWIN.DRADEREX_BiosFrwrd = 0
         DRADEREX_BiosWIN.BiosIntrpDateYN = 1
         DRADEREX_BiosIntrpDateFrm.Show()
+        Me.Close()
     End Sub
 
     Private Sub DRADEREX_SnglYrlyBios_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

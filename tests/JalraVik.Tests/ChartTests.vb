@@ -3,6 +3,15 @@ Imports JalraVik.My
 ''' <summary>Jobs 7 and 10 to 16: public figures, the chart picker, the four charts and the pass-through.</summary>
 Public Class ChartTests
 
+    ''' <summary>The chart's picture box drawn into a bitmap by its Paint handler, as PNG bytes.</summary>
+    Private Shared Function Drawing(box As PictureBox) As Byte()
+        Using picture As New Bitmap(box.Width, box.Height), stream As New IO.MemoryStream
+            box.DrawToBitmap(picture, New Rectangle(Point.Empty, box.Size))
+            picture.Save(stream, Imaging.ImageFormat.Png)
+            Return stream.ToArray()
+        End Using
+    End Function
+
     ''' <summary>A double chart from the picker: it asks for person two first, CLARENCE THOMAS.</summary>
     Private Shared Sub PickDoubleChart(button As String)
         Flows.PickChrisRock()
@@ -204,6 +213,52 @@ Public Class ChartTests
                    Dim chart = Forms.DRADEREX_DblYrlyBios
                    Assert.Equal({"13.1%", "64.3%", "0%", "25.8%"},
                                 {"PYrComboRate", "EYrComboRate", "IYrComboRate", "PEIYrTotalRate"}.Select(Function(n) Ui.Text(chart, n)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EachChartDrawsTheSamePictureEveryTime()
+        Ui.Run(Sub()
+                   Flows.PickChrisRock()
+                   Ui.Click(Forms.DRADEREX_PickBios, "SnglDlyBiosBtn")
+                   Dim daily = Forms.DRADEREX_SnglBios.SnglDayBioPicWin
+                   Assert.Equal(Drawing(daily), Drawing(daily))
+                   Ui.Click(Forms.DRADEREX_SnglBios, "DRADEREX_SnglBiosOK")
+                   Ui.Click(Forms.DRADEREX_PickBios, "DblYrlyBiosBtn")
+                   Flows.PickPublicFigure("CLARENCE THOMAS,  DOB:    6/23/1948")
+                   Dim yearly = Forms.DRADEREX_DblYrlyBios.DRADEREX_DblYrlyBioPicWIN
+                   Assert.Equal(Drawing(yearly), Drawing(yearly))
+                   Assert.Equal(2028, DRADEREX_BiosWIN.ChrtYear)
+                   Ui.Click(Forms.DRADEREX_DblYrlyBios, "DRADEREX_DblYrlyOKbTN")
+                   Ui.Click(Forms.DRADEREX_PickBios, "DblDlyBiosBtn")
+                   Dim twoPeople = Forms.DRADEREX_DblDlyBios.DRADEREX_DblDlyBioPicWIN
+                   Assert.Equal(Drawing(twoPeople), Drawing(twoPeople))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewDateOnTheYearlyAndDoubleDailyChartsRedrawsThemFromTheNewDate()
+        Ui.Run(Sub()
+                   Flows.PickChrisRock()
+                   Ui.Click(Forms.DRADEREX_PickBios, "SnglYrlyBiosBtn")
+                   Ui.Click(Forms.DRADEREX_SnglYrlyBios, "DRADEREX_SYrBioOthrDateBtn")
+                   Flows.ChooseStartDate(#5/5/2030#)
+                   Ui.Paint(Forms.DRADEREX_SnglYrlyBios)
+                   Assert.Equal(2034, DRADEREX_BiosWIN.ChrtYear)
+                   Ui.Click(Forms.DRADEREX_SnglYrlyBios, "DRADEREX_SnglYrlyOK")
+                   Ui.Click(Forms.DRADEREX_PickBios, "DblYrlyBiosBtn")
+                   Flows.PickPublicFigure("CLARENCE THOMAS,  DOB:    6/23/1948")
+                   Ui.Click(Forms.DRADEREX_DblYrlyBios, "DRADEREX_DYBioOthrDateBtn")
+                   Flows.ChooseStartDate(#7/7/2040#)
+                   Ui.Paint(Forms.DRADEREX_DblYrlyBios)
+                   Assert.Equal({2037, 2044}, {Forms.DRADEREX_DblYrlyBios.DYYear1, DRADEREX_BiosWIN.ChrtYear})
+                   Ui.Click(Forms.DRADEREX_DblYrlyBios, "DRADEREX_DblYrlyOKbTN")
+                   Ui.Click(Forms.DRADEREX_PickBios, "DblDlyBiosBtn")
+                   Ui.Click(Forms.DRADEREX_DblDlyBios, "DRADEREX_DDBioOthrDateBtn")
+                   Flows.ChooseStartDate(#3/1/2025#)
+                   Ui.Paint(Forms.DRADEREX_DblDlyBios)
+                   Assert.Equal(#3/1/2025#, CDate(Forms.DRADEREX_DblDlyBios.DDBiosIntrpDate.Text))
+                   Assert.Equal(#5/20/2025#, DRADEREX_BiosWIN.IntrpDate1)
                End Sub)
     End Sub
 End Class
