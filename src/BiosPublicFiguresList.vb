@@ -2,6 +2,8 @@ Public Class BiosPublicFiguresList
 
 
     Public Sub CelebChoiceBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CelebChoiceBtn.Click
+        ' With no name chosen there is no date to read, so the list stays open for a choice.
+        If CelebNamesDropList.Text.Length < 10 Then Exit Sub
         DialogResult = DialogResult.OK
 
 
@@ -9,9 +11,10 @@ Public Class BiosPublicFiguresList
             Case 0
                 DRADEREX_BiosWIN.IntrpName1 = CelebNamesDropList.Text
                 ' Mid is 1-based, so starting at Length-9 keeps the last ten characters, e.g. "
-                ' 12/2/1983". Every list item must end in its M/D/YYYY date.
-                DRADEREX_BiosWIN.BiosDOB1 = Mid(CelebNamesDropList.Text,
-                                             CelebNamesDropList.Text.Length - 9)
+                ' 12/2/1983". Every list item must end in its M/D/YYYY date, which is read as
+                ' month first whatever the machine's date order.
+                DRADEREX_BiosWIN.BiosDOB1 = Date.Parse(Mid(CelebNamesDropList.Text,
+                                             CelebNamesDropList.Text.Length - 9), Globalization.CultureInfo.InvariantCulture)
                 ' Splits the date into MONTH1, DAY1 and YEAR1 before CalcDate is called.
                 SeparateDateB()
                 DRADEREX_BiosDataEntr.CalcDate()
@@ -37,8 +40,8 @@ Public Class BiosPublicFiguresList
                         Select Case DRADEREX_BiosWIN.SecndBioYN
                             Case 0
                                 DRADEREX_BiosWIN.IntrpName2 = CelebNamesDropList.Text
-                                DRADEREX_BiosWIN.BiosDOB2 = Mid(CelebNamesDropList.Text,
-                                                             CelebNamesDropList.Text.Length - 9)
+                                DRADEREX_BiosWIN.BiosDOB2 = Date.Parse(Mid(CelebNamesDropList.Text,
+                                                             CelebNamesDropList.Text.Length - 9), Globalization.CultureInfo.InvariantCulture)
 
                                 ' Cleared before GETLIVEDAYS2 is called.
                                 DRADEREX_BiosWIN.LIVEDAYS2 = 0

@@ -13,6 +13,8 @@ Public Class DRADEREX_BiosSelectFileName
 
     Public Sub BiosBName_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BiosBName_OK.Click
 
+        ' With no name chosen there is no date to read, so the list stays open for a choice.
+        If BiosNamesList.Text.Length < 10 Then Exit Sub
         ' Set before Close so a caller using ShowDialog receives OK on every path below.
         Me.DialogResult = Windows.Forms.DialogResult.OK
 
@@ -21,8 +23,8 @@ Public Class DRADEREX_BiosSelectFileName
                 DRADEREX_BiosWIN.IntrpName1 = BiosNamesList.Text
                 ' The last 10 characters of the entry are taken as the birth date, e.g. "Jane
                 ' 01/02/1990" gives "01/02/1990", so every entry must end with a 10-character
-                ' date.
-                DRADEREX_BiosWIN.BiosDOB1 = Mid(BiosNamesList.Text, BiosNamesList.Text.Length - 9)
+                ' date. It is read as month first whatever the machine's date order.
+                DRADEREX_BiosWIN.BiosDOB1 = Date.Parse(Mid(BiosNamesList.Text, BiosNamesList.Text.Length - 9), Globalization.CultureInfo.InvariantCulture)
                 ' Must follow the BiosDOB1 assignment, because SeparateDateB reads it.
                 SeparateDateB()
                 DRADEREX_BiosDataEntr.CalcDate()
@@ -43,7 +45,7 @@ Public Class DRADEREX_BiosSelectFileName
                         Select Case DRADEREX_BiosWIN.SecndBioYN
                             Case 0
                                 DRADEREX_BiosWIN.IntrpName2 = BiosNamesList.Text
-                                DRADEREX_BiosWIN.BiosDOB2 = Mid(BiosNamesList.Text, BiosNamesList.Text.Length - 9)
+                                DRADEREX_BiosWIN.BiosDOB2 = Date.Parse(Mid(BiosNamesList.Text, BiosNamesList.Text.Length - 9), Globalization.CultureInfo.InvariantCulture)
                                 DRADEREX_BiosWIN.LIVEDAYS2 = 0 'Initialize for each Bios Data entry
                                 DRADEREX_BiosNameEnter2.GETLIVEDAYS2()
                                 ' Runs after BiosDOB2 is set, since it splits that value and
@@ -91,7 +93,7 @@ Public Class DRADEREX_BiosSelectFileName
     ''' first.
     ''' </summary>
     Public Sub ReadAstroMSBiosDatFile() 'PROCESSES BIOS NAMES LIST
-        Dim AstroMSBiosDataFile As New System.IO.StreamReader _
+        Using AstroMSBiosDataFile As New System.IO.StreamReader _
             ("DRADEREX_CelebBiosDataFile.txt")
         Select Case DRADEREX_BiosWIN.ViewAllNames
             Case 0 'Display only Birth Names matching search name.
@@ -117,6 +119,7 @@ Public Class DRADEREX_BiosSelectFileName
                 Loop
         End Select
         AstroMSBiosDataFile.Close()
+        End Using
     End Sub
 
     Private Sub DRADEREX_BiosSelectFileName_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load

@@ -23,22 +23,22 @@ Public Class DRADEREX_BiosWIN
             Handles DRADEREX_NewNmeBtn.Click
 
         ' FrstBioYN 0 opens entry for the first person. FrstBioYN 1 with BiosData2 and SecndBioYN
-        ' both 0 opens entry for the second person. Any other combination opens nothing.
+        ' both 0 opens entry for the second person. Any other combination opens nothing, and this
+        ' window stays shown.
         Select Case FrstBioYN
             Case 0 'Starts date entry for first name
                 DRADEREX_BiosDataEntr.Show()
+                Me.Hide()
             Case 1
                 Select Case BiosData2
                     Case 0
                         Select Case SecndBioYN
                             Case 0
                                 DRADEREX_BiosNameEnter2.Show()
+                                Me.Hide()
                         End Select
                 End Select
         End Select
-        ' This runs in every case, so when no branch matches, this window is hidden and no other
-        ' window is shown.
-        Me.Hide()
 
     End Sub
 

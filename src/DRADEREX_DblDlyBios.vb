@@ -137,8 +137,8 @@ Public Class DRADEREX_DblDlyBios
                     DRADEREX_BiosWIN.ChrtMNTH = DRADEREX_SnglBios.BiosSDMNTH
                     DRADEREX_BiosWIN.ChrtDay = DDChrtDay
                     DRADEREX_BiosWIN.ChrtYear = DDChrtYear
-                    ' CDate parses this month/day/year string using the current culture.
-                    DRADEREX_BiosWIN.IntrpDate1 = CDate(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString)
+                    ' Read month first, whatever the machine's date order.
+                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString, Globalization.CultureInfo.InvariantCulture)
 
                     Exit For
                 Case Else
@@ -355,6 +355,8 @@ D22ISet:
         LASTIYPD21SET = (8 + (118 * ((DRADEREX_BiosWIN.LIVEDAYS / 33) - Fix((DRADEREX_BiosWIN.LIVEDAYS / 33)))) + 1)
         LASTIXPD22SET = 25
         LASTIYPD22SET = Fix(8 + (118 * ((DRADEREX_BiosWIN.LIVEDAYS2 / 33) - Fix((DRADEREX_BiosWIN.LIVEDAYS2 / 33)))))
+        LASTPYPD22SET = Fix(8 + (118 * ((DRADEREX_BiosWIN.LIVEDAYS2 / 23) - Fix((DRADEREX_BiosWIN.LIVEDAYS2 / 23)))))
+        LASTEYPD22SET = Fix(8 + (118 * ((DRADEREX_BiosWIN.LIVEDAYS2 / 28) - Fix((DRADEREX_BiosWIN.LIVEDAYS2 / 28)))))
     End Sub
 
     Public Sub CalcPED2PEIPSets()
@@ -498,7 +500,7 @@ D22ISet:
                             DRADEREX_BiosWIN.ChrtDay = 1
                     End Select
                     DRADEREX_BiosWIN.ChrtYear = DRADEREX_BiosWIN.ChrtYear
-                    DRADEREX_BiosWIN.IntrpDate1 = CDate(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString)
+                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString, Globalization.CultureInfo.InvariantCulture)
 
             End Select
             DRADEREX_BiosWIN.DRADEREX_BiosBackStep = CDate(DRADEREX_BiosWIN.IntrpDate1.ToShortDateString)

@@ -170,17 +170,17 @@ Public Class DRADEREX_DblYrlyBios
             LASTIXPDYSET2 = NOWIXPDYSET2
             LASTIYPDYSET2 = NOWIYPDYSET2
             ' Y values come from the current PHYSXPDY before it advances by 2, so each point's x
-            ' and y belong together. The intellectual x omits the day offset.
+            ' and y belong together. All three curves take the day offset.
             CalcDYPEIPSets2()
 
             NOWPXPDYSET1 = 25 + PHYSXPDY + PntAddDY1
             NOWEXPDYSET1 = 25 + PHYSXPDY + PntAddDY1
-            NOWIXPDYSET1 = 25 + PHYSXPDY
+            NOWIXPDYSET1 = 25 + PHYSXPDY + PntAddDY1
             ONOFFDYE1 = ONOFFDYE1 + 1
             ONOFFDYI1 = ONOFFDYI1 + 1
             NOWPXPDYSET2 = 25 + PHYSXPDY + PntAddDY2
             NOWEXPDYSET2 = 25 + PHYSXPDY + PntAddDY2
-            NOWIXPDYSET2 = 25 + PHYSXPDY
+            NOWIXPDYSET2 = 25 + PHYSXPDY + PntAddDY2
             ONOFFDYE2 = ONOFFDYE2 + 1
             ONOFFDYI2 = ONOFFDYI2 + 1
             PHYSXPDY = PHYSXPDY + 2

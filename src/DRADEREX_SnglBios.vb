@@ -180,7 +180,7 @@ Public Class DRADEREX_SnglBios
                     Dim IntrpDate88 As String()
                     '//'  Use last grph day as interp day for biorhythm interp
                     IntrpDate88 = {DRADEREX_BiosWIN.ChrtMNTH.ToString, "/", DRADEREX_BiosWIN.ChrtDay.ToString, "/", DRADEREX_BiosWIN.ChrtYear.ToString}
-                    DRADEREX_BiosWIN.IntrpDate1 = String.Concat(IntrpDate88)
+                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(String.Concat(IntrpDate88), Globalization.CultureInfo.InvariantCulture)
                     Exit For
                 Case Else
             End Select
@@ -591,7 +591,7 @@ Public Class DRADEREX_SnglBios
                     Dim IntrpDate8 As String()
                     '//'  Use last grph day as interp day for biorhythm interp
                     IntrpDate8 = {DRADEREX_BiosWIN.ChrtMNTH.ToString, "/", DRADEREX_BiosWIN.ChrtDay.ToString, "/", DRADEREX_BiosWIN.ChrtYear.ToString}
-                    DRADEREX_BiosWIN.IntrpDate1 = String.Concat(IntrpDate8)
+                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(String.Concat(IntrpDate8), Globalization.CultureInfo.InvariantCulture)
             End Select
             ' This is updated every pass, so the next Back press starts from the last date
             ' reached.

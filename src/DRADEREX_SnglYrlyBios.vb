@@ -137,12 +137,15 @@ Public Class DRADEREX_SnglYrlyBios
                 PntAdd1 = 7
         End Select
 
-        If DRADEREX_BiosWIN.YEAR1 = DRADEREX_BiosWIN.YEARA Then
+        If DRADEREX_BiosWIN.YEAR1 = SYYear1 Then
             ' When the chart starts in the birth year, plotting begins at the birth month. For
             ' example, month 4, day 10 gives x = 27 + 24 + 4 = 55.
             NOWPXPY1SET = 27 + (DRADEREX_BiosWIN.MONTH1 - 1) * 8 + PntAdd1
             NOWEXPY1SET = 27 + (DRADEREX_BiosWIN.MONTH1 - 1) * 8 + PntAdd1
             NOWIXPY1SET = 27 + (DRADEREX_BiosWIN.MONTH1 - 1) * 8 + PntAdd1
+            ' The first segment and the loop start there too, so no line runs back to the left.
+            LASTPXPY1SET = NOWPXPY1SET : LASTEXPY1SET = NOWEXPY1SET : LASTIXPY1SET = NOWIXPY1SET
+            BiodayY1 = 2 + (DRADEREX_BiosWIN.MONTH1 - 1) * 8 : PHYSXPY1 = BiodayY1
         Else
             NOWPXPY1SET = 25 : NOWEXPY1SET = 25 : NOWIXPY1SET = 25
         End If
@@ -182,7 +185,7 @@ Public Class DRADEREX_SnglYrlyBios
 
             NOWPXPY1SET = 25 + PHYSXPY1 + PntAdd1
             NOWEXPY1SET = 25 + PHYSXPY1 + PntAdd1
-            NOWIXPY1SET = 25 + PHYSXPY1
+            NOWIXPY1SET = 25 + PHYSXPY1 + PntAdd1
             ONOFFY1E = ONOFFY1E + 1 : ONOFFY1I = ONOFFY1I + 1
         Next
 
@@ -289,7 +292,7 @@ Public Class DRADEREX_SnglYrlyBios
         Me.Close()
     End Sub
 
-    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_SnglYrlyClose.Click, DRADEREX_SnglYrlyClose.Click
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_SnglYrlyClose.Click
         DRADEREX_BiosWIN.DRADEREX_BiosFrwrd = 0 : DRADEREX_BiosWIN.Bios2Type = 3
         DRADEREX_PickBios.Show()
         DialogResult = Windows.Forms.DialogResult.Cancel

@@ -103,6 +103,20 @@ Public Class ChartTests
     End Sub
 
     <Fact>
+    Public Sub PublicFiguresWaitForAChoiceAndReadTheDateMonthFirst()
+        Ui.Run(Sub()
+                   Flows.PassTheLicence()
+                   Ui.Click(Forms.DRADEREX_BiosWIN, "DRADEREX_FileNmesBtn")
+                   Ui.Click(Forms.BiosPublicFiguresList, "CelebChoiceBtn")
+                   Assert.Equal({"BiosPublicFiguresList"}, Ui.Shown())
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                   Ui.Part(Of ComboBox)(Forms.BiosPublicFiguresList, "CelebNamesDropList").SelectedItem = "CHRIS ROCK,  DOB:    2/7/1965"
+                   Ui.Click(Forms.BiosPublicFiguresList, "CelebChoiceBtn")
+                   Assert.Equal(#2/7/1965#, DRADEREX_BiosWIN.BiosDOB1)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PickerOpensEachChartAndSendsADoubleChartToTheMainWindowForPersonTwo()
         Ui.Run(Sub()
                    Flows.PickChrisRock()
@@ -137,7 +151,7 @@ Public Class ChartTests
     End Sub
 
     <Fact>
-    Public Sub IsLeapYearTellsEveryFourthYear()
+    Public Sub IsLeapYearTellsTheLeapYears()
         Ui.Run(Sub()
                    DRADEREX_BiosWIN.ChrtYear = 2024
                    Assert.Equal(1, Forms.DRADEREX_PickBios.IsLeapYear())
@@ -179,6 +193,48 @@ Public Class ChartTests
                    Assert.Equal({"DRADEREX_BiosIntrpDateFrm"}, Ui.Shown())
                    Ui.Click(Forms.DRADEREX_BiosIntrpDateFrm, "IntrpDateCancel_Bttn")
                    Assert.Equal({"DRADEREX_SnglBios"}, Ui.Shown())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DailyChartsStepTheirDatesMonthFirstOnADayFirstMachine()
+        Ui.Run(Sub()
+                   Flows.PickChrisRock()
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                   Ui.Click(Forms.DRADEREX_PickBios, "SnglDlyBiosBtn")
+                   Ui.Paint(Forms.DRADEREX_SnglBios)
+                   Assert.Equal(#4/14/2024#, DRADEREX_BiosWIN.IntrpDate1)
+                   Ui.Click(Forms.DRADEREX_SnglBios, "BackBtnSnglDay")
+                   Assert.Equal(#11/6/2023#, DRADEREX_BiosWIN.IntrpDate1)
+                   Ui.Click(Forms.DRADEREX_SnglBios, "DRADEREX_SnglBiosOK")
+                   Ui.Click(Forms.DRADEREX_PickBios, "DblDlyBiosBtn")
+                   Flows.PickPublicFigure("CLARENCE THOMAS,  DOB:    6/23/1948")
+                   Ui.Paint(Forms.DRADEREX_DblDlyBios)
+                   Assert.Equal(#4/14/2024#, DRADEREX_BiosWIN.IntrpDate1)
+                   Ui.Click(Forms.DRADEREX_DblDlyBios, "BackBtn_DblDlyBios")
+                   Assert.Equal(#11/6/2023#, DRADEREX_BiosWIN.IntrpDate1)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SingleYearlyInTheBirthYearStartsTheCurvesAtTheBirthMonth()
+        Ui.Run(Sub()
+                   Flows.PassTheLicence()
+                   Flows.EnterPersonOne("ALICE", #9/15/2020#)
+                   Flows.ChooseStartDate(#3/10/2023#)
+                   Ui.Click(Forms.DRADEREX_PickBios, "SnglYrlyBiosBtn")
+                   Assert.Equal(2020, Forms.DRADEREX_SnglYrlyBios.SYChrtYear)
+                   Dim box = Forms.DRADEREX_SnglYrlyBios.DRADEREX_SnglYrlyBiosPicWIN
+                   Using picture As New Bitmap(box.Width, box.Height)
+                       box.DrawToBitmap(picture, New Rectangle(Point.Empty, box.Size))
+                       ' September, day 15, starts at x = 27 + 64 + 4 = 95.
+                       Dim curve = Color.Firebrick.ToArgb()
+                       For x = 0 To 94
+                           For y = 0 To box.Height - 1
+                               Assert.NotEqual(curve, picture.GetPixel(x, y).ToArgb())
+                           Next
+                       Next
+                   End Using
                End Sub)
     End Sub
 

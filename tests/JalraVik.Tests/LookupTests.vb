@@ -55,6 +55,21 @@ Public Class LookupTests
     End Sub
 
     <Fact>
+    Public Sub OkWaitsForAChoiceAndReadsTheDateMonthFirst()
+        Ui.Run(Sub()
+                   Flows.PassTheLicence()
+                   Forms.ChooseNmeLookup.Show()
+                   Ui.Click(Forms.ChooseNmeLookup, "ViewAllNmesBtn")
+                   Ui.Click(Forms.DRADEREX_BiosSelectFileName, "BiosBName_OK")
+                   Assert.Equal({"DRADEREX_BiosSelectFileName"}, Ui.Shown())
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                   Forms.DRADEREX_BiosSelectFileName.BiosNamesList.SelectedItem = "CHRIS ROCK,  DOB:    2/7/1965"
+                   Ui.Click(Forms.DRADEREX_BiosSelectFileName, "BiosBName_OK")
+                   Assert.Equal(#2/7/1965#, DRADEREX_BiosWIN.BiosDOB1)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub OkOnListedNamesStoresPersonOneThenPersonTwo()
         Ui.Run(Sub()
                    Flows.PassTheLicence()
