@@ -45,6 +45,9 @@ Public Class DRADEREX_BiosWhichNmes
 
         DRADEREX_BiosWIN.IntrpName2 = IntrpNmeTmp
         DRADEREX_BiosWIN.BiosDOB2 = DRADEREX_BiosDOBTmp
+        ' The yearly charts read the month, day and year parts, so they follow their birth dates.
+        BiosPublicFiguresList.SeparateDateB()
+        BiosPublicFiguresList.SeparateDateB2()
         ' Each day count goes with its person, as the replace buttons show, so both are cleared
         ' once the birth dates trade places.
         DRADEREX_BiosWIN.LIVEDAYS = 0

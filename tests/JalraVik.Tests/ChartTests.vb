@@ -168,6 +168,7 @@ Public Class ChartTests
                    Ui.Click(Forms.DRADEREX_BiosWhichNmes, "NamesSwitchr")
                    Assert.Equal({"BOB", "ALICE"}, {DRADEREX_BiosWIN.IntrpName1, DRADEREX_BiosWIN.IntrpName2})
                    Assert.Equal({#1/2/1985#, #6/15/1990#}, {DRADEREX_BiosWIN.BiosDOB1, DRADEREX_BiosWIN.BiosDOB2})
+                   Assert.Equal({1, 2, 1985, 6, 15, 1990}, {DRADEREX_BiosWIN.MONTH1, DRADEREX_BiosWIN.DAY1, DRADEREX_BiosWIN.YEAR1, DRADEREX_BiosWIN.MONTH2, DRADEREX_BiosWIN.DAY2, DRADEREX_BiosWIN.YEAR2})
                    Assert.Equal({"DRADEREX_PickBios"}, Ui.Shown())
                    Ui.Click(Forms.DRADEREX_PickBios, "DRADEREX_BiosNewNmesYN")
                    Ui.Click(Forms.DRADEREX_BiosWhichNmes, "DRADEREX_BiosReplace2Btn")
