@@ -3,11 +3,17 @@ Imports JalraVik.My
 ''' <summary>Jobs 7 and 10 to 16: public figures, the chart picker, the four charts and the pass-through.</summary>
 Public Class ChartTests
 
-    ''' <summary>The chart's picture box drawn into a bitmap by its Paint handler, as PNG bytes.</summary>
+    ''' <summary>The chart's picture box drawn into a bitmap by its Paint handler.</summary>
+    Private Shared Function Picture(box As PictureBox) As Bitmap
+        Dim drawn As New Bitmap(box.Width, box.Height)
+        box.DrawToBitmap(drawn, New Rectangle(Point.Empty, box.Size))
+        Return drawn
+    End Function
+
+    ''' <summary>The chart's picture, as PNG bytes.</summary>
     Private Shared Function Drawing(box As PictureBox) As Byte()
-        Using picture As New Bitmap(box.Width, box.Height), stream As New IO.MemoryStream
-            box.DrawToBitmap(picture, New Rectangle(Point.Empty, box.Size))
-            picture.Save(stream, Imaging.ImageFormat.Png)
+        Using drawn = Picture(box), stream As New IO.MemoryStream
+            drawn.Save(stream, Imaging.ImageFormat.Png)
             Return stream.ToArray()
         End Using
     End Function
@@ -226,13 +232,12 @@ Public Class ChartTests
                    Ui.Click(Forms.DRADEREX_PickBios, "SnglYrlyBiosBtn")
                    Assert.Equal(2020, Forms.DRADEREX_SnglYrlyBios.SYChrtYear)
                    Dim box = Forms.DRADEREX_SnglYrlyBios.DRADEREX_SnglYrlyBiosPicWIN
-                   Using picture As New Bitmap(box.Width, box.Height)
-                       box.DrawToBitmap(picture, New Rectangle(Point.Empty, box.Size))
+                   Using drawn = Picture(box)
                        ' September, day 15, starts at x = 27 + 64 + 4 = 95.
                        Dim curve = Color.Firebrick.ToArgb()
                        For x = 0 To 94
                            For y = 0 To box.Height - 1
-                               Assert.NotEqual(curve, picture.GetPixel(x, y).ToArgb())
+                               Assert.NotEqual(curve, drawn.GetPixel(x, y).ToArgb())
                            Next
                        Next
                    End Using
