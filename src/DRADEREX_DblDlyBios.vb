@@ -123,10 +123,10 @@ Public Class DRADEREX_DblDlyBios
         For D = 1 To 9
             g.DrawString(DDChrtDay, New Font("Arial", 7), Brushes.Red, New PointF(DDChrtDayx, 138))
 
-            g.DrawString(DDMONTHNM, New Font("Arial", 7), Brushes.Red, New PointF((DDChrtDayx - 17), 150))
+            g.DrawString(DDMONTHNM, New Font("Arial", 7), Brushes.Red, New PointF(DDChrtDayx - 17, 150))
             Select Case D
                 Case 1
-                    g.DrawString(DDChrtYear, New Font("Arial", 7), Brushes.Red, New PointF((DDChrtDayx - 17), 159))
+                    g.DrawString(DDChrtYear, New Font("Arial", 7), Brushes.Red, New PointF(DDChrtDayx - 17, 159))
             End Select
 
             ' The counter is checked before it is increased. On the ninth label it reads 8, so
@@ -256,9 +256,9 @@ D22ISet:
         ' fractional part. For example, 100 days gives 100/23 = 4.3478, and 0.3478 × 23 = 8.0, so
         ' the value is 8. Assigning to Integer rounds away floating error. A negative LIVEDAYS2
         ' gives a negative remainder, because Fix truncates toward zero.
-        PHYSDAYS2 = (23 * ((DRADEREX_BiosWIN.LIVEDAYS2 / 23) - Fix((DRADEREX_BiosWIN.LIVEDAYS2 / 23))))
-        EMOTDAYS2 = (28 * ((DRADEREX_BiosWIN.LIVEDAYS2 / 28) - Fix((DRADEREX_BiosWIN.LIVEDAYS2 / 28))))
-        INTELDAYS2 = (33 * ((DRADEREX_BiosWIN.LIVEDAYS2 / 33) - Fix((DRADEREX_BiosWIN.LIVEDAYS2 / 33))))
+        PHYSDAYS2 = 23 * (DRADEREX_BiosWIN.LIVEDAYS2 / 23 - Fix(DRADEREX_BiosWIN.LIVEDAYS2 / 23))
+        EMOTDAYS2 = 28 * (DRADEREX_BiosWIN.LIVEDAYS2 / 28 - Fix(DRADEREX_BiosWIN.LIVEDAYS2 / 28))
+        INTELDAYS2 = 33 * (DRADEREX_BiosWIN.LIVEDAYS2 / 33 - Fix(DRADEREX_BiosWIN.LIVEDAYS2 / 33))
     End Sub
 
     ''' <summary>
@@ -297,15 +297,15 @@ D22ISet:
     End Sub
 
     Public Sub LiveAtBirthDly2()
-        DRADEREX_BiosWIN.LIVEDaysAtBirth2 = 000000000000.0000000000000000000000000000000000000000000
+        DRADEREX_BiosWIN.LIVEDaysAtBirth2 = 0
         ' Counts the days between the two birth dates. The sign is dropped next, so the order of
         ' the two dates does not matter and each remainder stays in 0 to cycle−1.
-        DRADEREX_BiosWIN.LIVEDaysAtBirth2 = (DateDiff(DateInterval.Day, DRADEREX_BiosWIN.BiosDOB1, DRADEREX_BiosWIN.BiosDOB2))
+        DRADEREX_BiosWIN.LIVEDaysAtBirth2 = DateDiff(DateInterval.Day, DRADEREX_BiosWIN.BiosDOB1, DRADEREX_BiosWIN.BiosDOB2)
         'NEGATIVE TO POSITIVE
         If DRADEREX_BiosWIN.LIVEDaysAtBirth2 < 0 Then DRADEREX_BiosWIN.LIVEDaysAtBirth2 = -DRADEREX_BiosWIN.LIVEDaysAtBirth2
-        PHYSDblDays1 = (23 * ((DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 23) - Fix((DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 23))))
-        EMOTDblDays1 = (28 * ((DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 28) - Fix((DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 28))))
-        INTELDblDays1 = (33 * ((DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 33) - Fix((DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 33))))
+        PHYSDblDays1 = 23 * (DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 23 - Fix(DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 23))
+        EMOTDblDays1 = 28 * (DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 28 - Fix(DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 28))
+        INTELDblDays1 = 33 * (DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 33 - Fix(DRADEREX_BiosWIN.LIVEDaysAtBirth2 / 33))
     End Sub
 
     ''' <summary>
@@ -316,19 +316,19 @@ D22ISet:
     Public Sub PEIDlyPercent()
         ' Must run first, because it fills PHYSDblDays1, EMOTDblDays1 and INTELDblDays1.
         LiveAtBirthDly2()
-        PDlyPrcent = (Fix(PHYSDblDays1 / 23 * 1000))
-        PDlyPrcent = (PDlyPrcent * 0.1)
-        EDlyPrcent = (Fix(EMOTDblDays1 / 28 * 1000))
-        EDlyPrcent = (EDlyPrcent * 0.1)
-        IDlyPrcent = (Fix(INTELDblDays1 / 33 * 1000))
-        IDlyPrcent = (IDlyPrcent * 0.1)
+        PDlyPrcent = Fix(PHYSDblDays1 / 23 * 1000)
+        PDlyPrcent = PDlyPrcent * 0.1
+        EDlyPrcent = Fix(EMOTDblDays1 / 28 * 1000)
+        EDlyPrcent = EDlyPrcent * 0.1
+        IDlyPrcent = Fix(INTELDblDays1 / 33 * 1000)
+        IDlyPrcent = IDlyPrcent * 0.1
 
         PDlyComboRate.Text = (100 - PDlyPrcent).ToString & "%"
         EDlyComboRate.Text = (100 - EDlyPrcent).ToString & "%"
         IDlyComboRate.Text = (100 - IDlyPrcent).ToString & "%"
         ' Overall is the mean of the three, cut to one decimal. For example, (78.3 + 50 + 60.6)/3
         ' = 62.966, which shows as 62.9%.
-        PEIDlyTotalRate.Text = (Fix(((((100 - (PDlyPrcent))) + ((100 - (EDlyPrcent))) + ((100 - (IDlyPrcent)))) / 3) * 10) * 0.1).ToString & "%"
+        PEIDlyTotalRate.Text = (Fix(((100 - PDlyPrcent) + (100 - EDlyPrcent) + (100 - IDlyPrcent)) / 3 * 10) * 0.1).ToString & "%"
 
     End Sub
 
@@ -339,30 +339,30 @@ D22ISet:
     ''' </summary>
     Public Sub CalcD2PEIPSets()
         'Offs shifted to lower xvalue by physxpd2 value down to 24 D2Offs +1
-        NOWPYPD21SET = Fix(((69 - (25 * (2 * Math.Sin(((PHYSXPD2 - ((24 - DRADEREX_SnglBios.PHYSDAYS1) * 8))) / 29.5)))))) + 1
-        NOWEYPD21SET = Fix(((69 - (25 * (2 * Math.Sin(((PHYSXPD2 - ((29 - DRADEREX_SnglBios.EMOTDAYS1) * 8))) / 35.5)))))) + 1
-        NOWIYPD21SET = Fix(((69 - (25 * (2 * Math.Sin(((PHYSXPD2 - ((34 - DRADEREX_SnglBios.INTELDAYS1) * 8))) / 42.5)))))) + 1
-        NOWIYPD22SET = Fix(((69 - (25 * (2 * Math.Sin(((PHYSXPD2 - ((34 - INTELDAYS2) * 8))) / 42.5)))))) + 1
+        NOWPYPD21SET = Fix(69 - 25 * (2 * Math.Sin((PHYSXPD2 - (24 - DRADEREX_SnglBios.PHYSDAYS1) * 8) / 29.5))) + 1
+        NOWEYPD21SET = Fix(69 - 25 * (2 * Math.Sin((PHYSXPD2 - (29 - DRADEREX_SnglBios.EMOTDAYS1) * 8) / 35.5))) + 1
+        NOWIYPD21SET = Fix(69 - 25 * (2 * Math.Sin((PHYSXPD2 - (34 - DRADEREX_SnglBios.INTELDAYS1) * 8) / 42.5))) + 1
+        NOWIYPD22SET = Fix(69 - 25 * (2 * Math.Sin((PHYSXPD2 - (34 - INTELDAYS2) * 8) / 42.5))) + 1
     End Sub
 
     Public Sub Init1D2PEISets()
         LASTPXPD21SET = 25
         ' The first LAST y maps the cycle fraction linearly onto 9 to 127, not through the sine.
-        LASTPYPD21SET = (8 + (118 * ((DRADEREX_BiosWIN.LIVEDAYS / 23) - Fix((DRADEREX_BiosWIN.LIVEDAYS / 23)))) + 1)
+        LASTPYPD21SET = 8 + 118 * (DRADEREX_BiosWIN.LIVEDAYS / 23 - Fix(DRADEREX_BiosWIN.LIVEDAYS / 23)) + 1
         LASTEXPD21SET = 25
-        LASTEYPD21SET = (8 + (118 * ((DRADEREX_BiosWIN.LIVEDAYS / 28) - Fix((DRADEREX_BiosWIN.LIVEDAYS / 28)))) + 1)
+        LASTEYPD21SET = 8 + 118 * (DRADEREX_BiosWIN.LIVEDAYS / 28 - Fix(DRADEREX_BiosWIN.LIVEDAYS / 28)) + 1
         LASTIXPD21SET = 25
-        LASTIYPD21SET = (8 + (118 * ((DRADEREX_BiosWIN.LIVEDAYS / 33) - Fix((DRADEREX_BiosWIN.LIVEDAYS / 33)))) + 1)
+        LASTIYPD21SET = 8 + 118 * (DRADEREX_BiosWIN.LIVEDAYS / 33 - Fix(DRADEREX_BiosWIN.LIVEDAYS / 33)) + 1
         LASTIXPD22SET = 25
-        LASTIYPD22SET = Fix(8 + (118 * ((DRADEREX_BiosWIN.LIVEDAYS2 / 33) - Fix((DRADEREX_BiosWIN.LIVEDAYS2 / 33)))))
-        LASTPYPD22SET = Fix(8 + (118 * ((DRADEREX_BiosWIN.LIVEDAYS2 / 23) - Fix((DRADEREX_BiosWIN.LIVEDAYS2 / 23)))))
-        LASTEYPD22SET = Fix(8 + (118 * ((DRADEREX_BiosWIN.LIVEDAYS2 / 28) - Fix((DRADEREX_BiosWIN.LIVEDAYS2 / 28)))))
+        LASTIYPD22SET = Fix(8 + 118 * (DRADEREX_BiosWIN.LIVEDAYS2 / 33 - Fix(DRADEREX_BiosWIN.LIVEDAYS2 / 33)))
+        LASTPYPD22SET = Fix(8 + 118 * (DRADEREX_BiosWIN.LIVEDAYS2 / 23 - Fix(DRADEREX_BiosWIN.LIVEDAYS2 / 23)))
+        LASTEYPD22SET = Fix(8 + 118 * (DRADEREX_BiosWIN.LIVEDAYS2 / 28 - Fix(DRADEREX_BiosWIN.LIVEDAYS2 / 28)))
     End Sub
 
     Public Sub CalcPED2PEIPSets()
         'Offs shifted to lower xvalue by physxpd2 value down to 24 D2Offs +1
-        NOWPYPD22SET = Fix(((69 - (25 * (2 * Math.Sin(((PHYSXPD2 - ((24 - PHYSDAYS2) * 8))) / 29.5)))))) + 1
-        NOWEYPD22SET = Fix(((69 - (25 * (2 * Math.Sin(((PHYSXPD2 - ((29 - EMOTDAYS2) * 8))) / 35.5)))))) + 1
+        NOWPYPD22SET = Fix(69 - 25 * (2 * Math.Sin((PHYSXPD2 - (24 - PHYSDAYS2) * 8) / 29.5))) + 1
+        NOWEYPD22SET = Fix(69 - 25 * (2 * Math.Sin((PHYSXPD2 - (29 - EMOTDAYS2) * 8) / 35.5))) + 1
     End Sub
 
     Public Sub TrnfrD2PEISet()
@@ -467,7 +467,7 @@ D22ISet:
         DRADEREX_BiosWIN.ChrtYear = DRADEREX_BiosWIN.DRADEREX_BiosBackStep.Year
         ' GrphDayCount is the number of days to count back through earlier months. The loop ends
         ' only once it is 0 or below, so the last pass always works with a non-positive count.
-        DRADEREX_BiosWIN.GrphDayCount = (80 - DRADEREX_BiosWIN.ChrtDay) 'DAYS NEEDED TO COUNTDOWN TO END OF GRAPH WINDOW IN ORDER TO START AT END OF CURRENT BIO AND DRAW BACKWARD A FULL BIO AGAIN
+        DRADEREX_BiosWIN.GrphDayCount = 80 - DRADEREX_BiosWIN.ChrtDay 'DAYS NEEDED TO COUNTDOWN TO END OF GRAPH WINDOW IN ORDER TO START AT END OF CURRENT BIO AND DRAW BACKWARD A FULL BIO AGAIN
         Do While DRADEREX_BiosWIN.GrphDayCount > 0 'KEEP STEPPING BACK A MONTH UNTIL GrphDayCount IS NO LONGER ABOVE 0
             DRADEREX_BiosWIN.ChrtMNTH = DRADEREX_BiosWIN.ChrtMNTH - 1 'NOW TAKES MONTH BACK TO PREVIOUS MONTH
             BiosDDMNTH = DRADEREX_BiosWIN.ChrtMNTH
@@ -493,7 +493,7 @@ D22ISet:
                     DRADEREX_BiosWIN.ChrtDay = DRADEREX_SnglBios.MONTHEND - DRADEREX_BiosWIN.ChrtDay
                     Select Case DRADEREX_BiosWIN.ChrtDay
                         Case Is < 0
-                            DRADEREX_BiosWIN.ChrtDay = (DRADEREX_BiosWIN.ChrtDay + (2 * (0 - DRADEREX_BiosWIN.ChrtDay)))
+                            DRADEREX_BiosWIN.ChrtDay = DRADEREX_BiosWIN.ChrtDay + 2 * (0 - DRADEREX_BiosWIN.ChrtDay)
                     End Select
                     Select Case DRADEREX_BiosWIN.ChrtDay
                         Case 0

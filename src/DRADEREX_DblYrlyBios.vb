@@ -258,18 +258,18 @@ Public Class DRADEREX_DblYrlyBios
         LiveAtBirth2()
         ' Keeps one decimal by truncation. PHYSDYMnths1 = 5 gives 5 / 23 = 0.21739, Fix 217, so
         ' 21.7, shown as 78.3%.
-        PYrPrcent = Fix((PHYSDYMnths1 / 23) * 1000)
+        PYrPrcent = Fix(PHYSDYMnths1 / 23 * 1000)
         PYrPrcent = PYrPrcent * 0.1
-        EYrPrcent = Fix((EMOTDYMnths1 / 28) * 1000)
+        EYrPrcent = Fix(EMOTDYMnths1 / 28 * 1000)
         EYrPrcent = EYrPrcent * 0.1
-        IYrPrcent = Fix((INTELDYMnths1 / 33) * 1000)
+        IYrPrcent = Fix(INTELDYMnths1 / 33 * 1000)
         IYrPrcent = IYrPrcent * 0.1
         PYrComboRate.Text = (100 - PYrPrcent).ToString & "%"
         EYrComboRate.Text = (100 - EYrPrcent).ToString & "%"
         IYrComboRate.Text = (100 - IYrPrcent).ToString & "%"
         ' The overall rate is the mean of the three shown rates. For example, 78.3, 64.3 and 39.4
         ' give 60.67 with further digits.
-        PEIYrTotalRate.Text = (CDec(((100 - PYrPrcent) + (100 - EYrPrcent) + (100 - IYrPrcent)) / 3) * 10 * 0.1).ToString & "%"
+        PEIYrTotalRate.Text = (((100 - PYrPrcent) + (100 - EYrPrcent) + (100 - IYrPrcent)) / 3 * 10 * 0.1).ToString & "%"
     End Sub
     Public Sub CalcDYPEIMnths2()
         ' The fractional part times the period gives the month count modulo 23, 28 or 33, plus

@@ -196,9 +196,9 @@ Public Class DRADEREX_SnglYrlyBios
         ' The curve swings 48 pixels either side of y = 68, so it stays between 20 and 116. Fix
         ' truncates toward zero before the subtraction. With PHYSMnths1 = 22 and PHYSXPY1 = 0 the
         ' sine is 0 and the point sits on 68.
-        NOWPYPY1SET = CInt(68 - Fix(24 * (2 * (Math.Sin(((PHYSXPY1 - ((22.0 - PHYSMnths1) * 8)) / 29.3))))))
-        NOWEYPY1SET = CInt(68 - Fix(24 * (2 * (Math.Sin(((PHYSXPY1 - ((27.0 - EMOTMnths1) * 8)) / 35.7))))))
-        NOWIYPY1SET = CInt(68 - Fix(24 * (2 * (Math.Sin(((PHYSXPY1 - ((33.0 - INTELMnths1) * 8)) / 42.3))))))
+        NOWPYPY1SET = 68 - Fix(24 * (2 * Math.Sin((PHYSXPY1 - (22 - PHYSMnths1) * 8) / 29.3)))
+        NOWEYPY1SET = 68 - Fix(24 * (2 * Math.Sin((PHYSXPY1 - (27 - EMOTMnths1) * 8) / 35.7)))
+        NOWIYPY1SET = 68 - Fix(24 * (2 * Math.Sin((PHYSXPY1 - (33 - INTELMnths1) * 8) / 42.3)))
     End Sub
 
     Public Sub SetPEIColors()
