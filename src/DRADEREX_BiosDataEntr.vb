@@ -118,12 +118,9 @@ Public Class DRADEREX_BiosDataEntr
                     Case Is < DRADEREX_BiosWIN.DAY1
                         Age -= 1
                     Case Is = DRADEREX_BiosWIN.DAY1
-                        Age = Age
                     Case Is > DRADEREX_BiosWIN.DAY1
-                        Age = Age
                 End Select
             Case Is > DRADEREX_BiosWIN.MONTH1
-                Age = Age
 
         End Select
         Return Age

@@ -70,8 +70,6 @@ Public Class DRADEREX_BiosWhichNmes
     End Sub
     Private Sub DRADEREX_BiosWhichNmes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DRADEREX_BiosIntrpDateFrm.CloseWhichBios()
-        DRADEREX_BiosReplace1Btn.Text = ""
-        DRADEREX_BiosReplace2Btn.Text = ""
         DRADEREX_BiosReplace1Btn.Text = DRADEREX_BiosWIN.IntrpName1
         DRADEREX_BiosReplace2Btn.Text = DRADEREX_BiosWIN.IntrpName2
     End Sub

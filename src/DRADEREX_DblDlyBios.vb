@@ -499,7 +499,6 @@ D22ISet:
                         Case 0
                             DRADEREX_BiosWIN.ChrtDay = 1
                     End Select
-                    DRADEREX_BiosWIN.ChrtYear = DRADEREX_BiosWIN.ChrtYear
                     DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString, Globalization.CultureInfo.InvariantCulture)
 
             End Select
@@ -535,7 +534,6 @@ D22ISet:
                 DRADEREX_BiosWIN.IntrpDate1 = CDate(DRADEREX_BiosWIN.Intrpstrtdate.ToShortDateString)
                 DDBiosIntrpDate.Text = DRADEREX_BiosWIN.Intrpstrtdate.ToShortDateString
                 BiosDDMNTH = DRADEREX_BiosWIN.ChrtMNTH
-                DDChrtDay = DRADEREX_BiosWIN.DAYA
                 DDChrtDay = DRADEREX_BiosWIN.DAYA
                 DRADEREX_SnglBios.BiosSDMNTH = DRADEREX_BiosWIN.MONTHA
                 DRADEREX_BiosWIN.ChrtMNTH = DRADEREX_BiosWIN.MONTHA

@@ -587,7 +587,6 @@ Public Class DRADEREX_SnglBios
                         Case 0
                             DRADEREX_BiosWIN.ChrtDay = 01
                     End Select
-                    DRADEREX_BiosWIN.ChrtYear = DRADEREX_BiosWIN.ChrtYear
                     Dim IntrpDate8 As String()
                     '//'  Use last grph day as interp day for biorhythm interp
                     IntrpDate8 = {DRADEREX_BiosWIN.ChrtMNTH.ToString, "/", DRADEREX_BiosWIN.ChrtDay.ToString, "/", DRADEREX_BiosWIN.ChrtYear.ToString}

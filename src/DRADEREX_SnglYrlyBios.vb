@@ -316,7 +316,6 @@ Public Class DRADEREX_SnglYrlyBios
         DRADEREX_SYBiosIntrpNme.Text = DRADEREX_BiosWIN.IntrpName1
 
         DRADEREX_SYBiosDOB1.Text = DRADEREX_BiosWIN.BiosDOB1.ToShortDateString
-        DRADEREX_SYBiosIntrpDate.Text = DRADEREX_BiosWIN.BiosDOB1
         DRADEREX_SYBiosIntrpDate.Text = (DRADEREX_BiosWIN.YEARA - 3).ToString
         ' Any value other than 0, 3 or 4 leaves SYChrtYear as it already was.
         Select Case DRADEREX_BiosWIN.DRADEREX_BiosFrwrd
