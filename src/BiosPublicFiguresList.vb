@@ -71,27 +71,15 @@ Public Class BiosPublicFiguresList
 
     Public Sub SeparateDateB()
         'SEPARATE DATE MMDDYYYY
-        Dim MON3 As Integer
-        Dim DY3 As Integer
-        Dim YR3 As Integer
-        MON3 = DRADEREX_BiosWIN.BiosDOB1.Month
-        DY3 = DRADEREX_BiosWIN.BiosDOB1.Day
-        YR3 = DRADEREX_BiosWIN.BiosDOB1.Year
-        DRADEREX_BiosWIN.MONTH1 = MON3
-        DRADEREX_BiosWIN.DAY1 = DY3
-        DRADEREX_BiosWIN.YEAR1 = YR3
+        DRADEREX_BiosWIN.MONTH1 = DRADEREX_BiosWIN.BiosDOB1.Month
+        DRADEREX_BiosWIN.DAY1 = DRADEREX_BiosWIN.BiosDOB1.Day
+        DRADEREX_BiosWIN.YEAR1 = DRADEREX_BiosWIN.BiosDOB1.Year
     End Sub
     Public Sub SeparateDateB2()
         'SEPARATE DATE MMDDYYYY
-        Dim MON3 As Integer
-        Dim DY3 As Integer
-        Dim YR3 As Integer
-        MON3 = DRADEREX_BiosWIN.BiosDOB2.Month
-        DY3 = DRADEREX_BiosWIN.BiosDOB2.Day
-        YR3 = DRADEREX_BiosWIN.BiosDOB2.Year
-        DRADEREX_BiosWIN.MONTH2 = MON3
-        DRADEREX_BiosWIN.DAY2 = DY3
-        DRADEREX_BiosWIN.YEAR2 = YR3
+        DRADEREX_BiosWIN.MONTH2 = DRADEREX_BiosWIN.BiosDOB2.Month
+        DRADEREX_BiosWIN.DAY2 = DRADEREX_BiosWIN.BiosDOB2.Day
+        DRADEREX_BiosWIN.YEAR2 = DRADEREX_BiosWIN.BiosDOB2.Year
         ' The parts are not zero-padded, so 7/4/1776 stays 7/4/1776.
         DRADEREX_DblDlyBios.DRADEREX_DBLDLYBiosDOB2.Text = DRADEREX_BiosWIN.MONTH2.ToString + "/" + DRADEREX_BiosWIN.DAY2.ToString + "/" + DRADEREX_BiosWIN.YEAR2.ToString
     End Sub

@@ -136,13 +136,10 @@ Public Class DRADEREX_PickBios
 
         'Determine if the chart year is a leap year
 
-        Dim DYVCG As Double
         ' NOWLPYR is 1 when ChrtYear divides evenly by 4, but not by 100 unless also by 400, and 0
         ' otherwise. For 2024, 2024 / 4 = 506 equals Fix(506), giving 1. For 2023, 505.75 differs
         ' from 505, giving 0. 1900 gives 0 and 2000 gives 1.
-        DYVCG = DRADEREX_BiosWIN.ChrtYear / 4
-
-        If DYVCG = Fix(DRADEREX_BiosWIN.ChrtYear / 4) And (DRADEREX_BiosWIN.ChrtYear Mod 100 <> 0 Or DRADEREX_BiosWIN.ChrtYear Mod 400 = 0) Then
+        If DRADEREX_BiosWIN.ChrtYear / 4 = Fix(DRADEREX_BiosWIN.ChrtYear / 4) And (DRADEREX_BiosWIN.ChrtYear Mod 100 <> 0 Or DRADEREX_BiosWIN.ChrtYear Mod 400 = 0) Then
             'REMAINDER IS ZERO and therefore this is a leap year. continue
             DRADEREX_BiosWIN.NOWLPYR = 1
         Else

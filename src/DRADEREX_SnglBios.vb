@@ -177,10 +177,8 @@ Public Class DRADEREX_SnglBios
                     DRADEREX_BiosWIN.ChrtMNTH = BiosSDMNTH
                     DRADEREX_BiosWIN.ChrtDay = SDChrtDay
                     DRADEREX_BiosWIN.ChrtYear = SDChrtYear
-                    Dim IntrpDate88 As String()
                     '//'  Use last grph day as interp day for biorhythm interp
-                    IntrpDate88 = {DRADEREX_BiosWIN.ChrtMNTH.ToString, "/", DRADEREX_BiosWIN.ChrtDay.ToString, "/", DRADEREX_BiosWIN.ChrtYear.ToString}
-                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(String.Concat(IntrpDate88), Globalization.CultureInfo.InvariantCulture)
+                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString, Globalization.CultureInfo.InvariantCulture)
                     Exit For
                 Case Else
             End Select
@@ -521,11 +519,9 @@ Public Class DRADEREX_SnglBios
         Me.Close()
     End Sub
     Private Sub FrwrdBtnSnglDay_Click(sender As Object, e As EventArgs) Handles FrwrdBtnSnglDay.Click
-        Dim IntrpNme1 As String
-        IntrpNme1 = DRADEREX_SDBiosIntrpNme1.Text
         ' When the shown name matches the entered name, forward stepping is switched off and only
         ' the message is shown.
-        If IntrpNme1 = DRADEREX_BiosWIN.BiosEntrNme1 Then
+        If DRADEREX_SDBiosIntrpNme1.Text = DRADEREX_BiosWIN.BiosEntrNme1 Then
             DRADEREX_BiosWIN.DRADEREX_BiosFrwrd = 0
             DRADEREX_BiosWIN.BiosFrwrdYN = 0
         End If
@@ -587,10 +583,8 @@ Public Class DRADEREX_SnglBios
                         Case 0
                             DRADEREX_BiosWIN.ChrtDay = 01
                     End Select
-                    Dim IntrpDate8 As String()
                     '//'  Use last grph day as interp day for biorhythm interp
-                    IntrpDate8 = {DRADEREX_BiosWIN.ChrtMNTH.ToString, "/", DRADEREX_BiosWIN.ChrtDay.ToString, "/", DRADEREX_BiosWIN.ChrtYear.ToString}
-                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(String.Concat(IntrpDate8), Globalization.CultureInfo.InvariantCulture)
+                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString, Globalization.CultureInfo.InvariantCulture)
             End Select
             ' This is updated every pass, so the next Back press starts from the last date
             ' reached.
