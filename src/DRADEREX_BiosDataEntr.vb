@@ -51,7 +51,7 @@ Public Class DRADEREX_BiosDataEntr
                                 DRADEREX_BiosWIN.IntrpName2 = DRADEREX_BiosUserNmeInput1.Text
                                 DRADEREX_BiosNameEnter2.SeparateDate2()
                                 DRADEREX_BiosWIN.BiosDOB2 = CDate(BiosDOBPicker1.Value.ToString)
-                                DRADEREX_BiosWIN.WriteBiosData = DRADEREX_BiosWIN.IntrpName2 & ",  DOB:   " & CStr(DRADEREX_BiosWIN.BiosDOB2.ToShortDateString)
+                                DRADEREX_BiosWIN.WriteBiosData = DRADEREX_BiosWIN.IntrpName2 & ",  DOB:   " & DRADEREX_BiosWIN.BiosDOB2.ToShortDateString
                                 ' Once 1, Load shows the demo limit message on every later
                                 ' open.
                                 DRADEREX_BiosWIN.BiosData2 = 1

@@ -38,7 +38,7 @@ Public Class DRADEREX_DblDlyBios
     Public DDMONTHNM As String
 
     Public Sub DRADEREX_DblDlyBioMain()
-        AddHandler DRADEREX_DblDlyBioPicWIN.Paint, New PaintEventHandler(AddressOf Me.DRADEREX_DblDlyBioPicWIN_Paint)
+        AddHandler DRADEREX_DblDlyBioPicWIN.Paint, AddressOf Me.DRADEREX_DblDlyBioPicWIN_Paint
         Me.Controls.Add(DRADEREX_DblDlyBioPicWIN)     'ADD THE PICTURE BOX TO THE MAIN FORM  
     End Sub
 
@@ -60,10 +60,9 @@ Public Class DRADEREX_DblDlyBios
         g.DrawLine(Pens.Green, 20, 104, 30, 104)
 
         ' Draws three rows of day ticks: top (y 5), middle (y 59 to 69) and bottom (y 123 to 133).
-        ' The string cases match the Integer only through implicit conversion.
         For WhchLne = 1 To 3
             Select Case WhchLne
-                Case "1"
+                Case 1
                     x1 = 35
                     y1 = 5
                     y11 = 5
@@ -71,7 +70,7 @@ Public Class DRADEREX_DblDlyBios
                     y2 = 13
                     y21 = 13
                     y22 = 18
-                Case "2"
+                Case 2
                     x1 = 35
                     y1 = 59
                     y11 = 59
@@ -79,7 +78,7 @@ Public Class DRADEREX_DblDlyBios
                     y2 = 69
                     y21 = 69
                     y22 = 74
-                Case "3"
+                Case 3
                     x1 = 35
                     y1 = 123
                     y11 = 123

@@ -44,7 +44,7 @@ Public Class DRADEREX_DblYrlyBios
         For WhchLne = 1 To 3
             Select Case WhchLne
 
-                Case "1"
+                Case 1
                     x1 = 35
                     y1 = 5
                     y11 = 5
@@ -52,7 +52,7 @@ Public Class DRADEREX_DblYrlyBios
                     y2 = 13
                     y21 = 13
                     y22 = 18
-                Case "2"
+                Case 2
                     x1 = 35
                     y1 = 59
                     y11 = 59
@@ -60,7 +60,7 @@ Public Class DRADEREX_DblYrlyBios
                     y2 = 69
                     y21 = 69
                     y22 = 74
-                Case "3"
+                Case 3
                     x1 = 35
                     y1 = 123
                     y11 = 123
@@ -89,7 +89,7 @@ Public Class DRADEREX_DblYrlyBios
         Next WhchLne
         ' Labels sit 96 px apart, which is twelve months of 8 px.
         For D = 1 To 8
-            g.DrawString(DYChrtYear, New System.Drawing.Font("Arial", 8), System.Drawing.Brushes.Red, New PointF(DYChrtDayx, 138))
+            g.DrawString(DYChrtYear, New Font("Arial", 8), Brushes.Red, New PointF(DYChrtDayx, 138))
             DYChrtDayx = DYChrtDayx + 96
             DYChrtYear = DYChrtYear + 1
         Next D

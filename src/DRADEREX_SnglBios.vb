@@ -108,7 +108,7 @@ Public Class DRADEREX_SnglBios
         '//'  TWIP Vertical Lines for P-E-I lines
         For WhchLne = 1 To 3 Step 1
             Select Case WhchLne
-                Case "1"
+                Case 1
                     x1 = 35
                     y1 = 5
                     y11 = 5
@@ -116,7 +116,7 @@ Public Class DRADEREX_SnglBios
                     y2 = 13
                     y21 = 13
                     y22 = 18
-                Case "2"
+                Case 2
                     x1 = 35
                     y1 = 62
                     y11 = 62
@@ -124,7 +124,7 @@ Public Class DRADEREX_SnglBios
                     y2 = 71
                     y21 = 72
                     y22 = 77
-                Case "3"
+                Case 3
                     x1 = 35
                     y1 = 123
                     y11 = 123

@@ -45,7 +45,7 @@ Public Class DRADEREX_SnglYrlyBios
 
     Public Sub DRADEREX_SnglYrlyBiosMain()
 
-        AddHandler DRADEREX_SnglYrlyBiosPicWIN.Paint, New PaintEventHandler(AddressOf DRADEREX_SnglYrlyBiosPicWIN_Paint)
+        AddHandler DRADEREX_SnglYrlyBiosPicWIN.Paint, AddressOf DRADEREX_SnglYrlyBiosPicWIN_Paint
         Controls.Add(DRADEREX_SnglYrlyBiosPicWIN)
 
     End Sub
@@ -70,11 +70,11 @@ Public Class DRADEREX_SnglYrlyBios
         WhchLne = 1
         Do
             Select Case WhchLne
-                Case Is = "1"
+                Case Is = 1
                     x1 = 35 : y1 = 5 : y11 = 5 : y12 = 5 : y2 = 13 : y21 = 13 : y22 = 18
-                Case Is = "2"
+                Case Is = 2
                     x1 = 35 : y1 = 59 : y11 = 59 : y12 = 54 : y2 = 69 : y21 = 69 : y22 = 74
-                Case Is = "3"
+                Case Is = 3
                     x1 = 35 : y1 = 123 : y11 = 123 : y12 = 118 : y2 = 133 : y21 = 133 : y22 = 138
             End Select
             g.DrawLine(Pens.Green, x1, y1, x1, y2)
@@ -211,18 +211,18 @@ Public Class DRADEREX_SnglYrlyBios
     Public Sub SetGrphColrs1()
         'THIS SETS THE PEI COLORS FOR LOADING UP THE PEI PLOTTING PROGRAM.
 
-        JalraVik.DRADEREX_SnglBios.PHYSCOLR = DRADEREX_SnglBios.PHYSCOLR1
-        JalraVik.DRADEREX_SnglBios.EMOTCOLR = DRADEREX_SnglBios.EMOTCOLR1
-        JalraVik.DRADEREX_SnglBios.INTLCOLOR = DRADEREX_SnglBios.INTLCOLOR1
+        DRADEREX_SnglBios.PHYSCOLR = DRADEREX_SnglBios.PHYSCOLR1
+        DRADEREX_SnglBios.EMOTCOLR = DRADEREX_SnglBios.EMOTCOLR1
+        DRADEREX_SnglBios.INTLCOLOR = DRADEREX_SnglBios.INTLCOLOR1
 
     End Sub
 
     Public Sub SetGrphColrs2()
         'THIS SETS THE PEI COLORS FOR LOADING UP THE PEI PLOTTING PROGRAM.
 
-        JalraVik.DRADEREX_SnglBios.PHYSCOLR = DRADEREX_SnglBios.PHYSCOLR2
-        JalraVik.DRADEREX_SnglBios.EMOTCOLR = DRADEREX_SnglBios.EMOTCOLR2
-        JalraVik.DRADEREX_SnglBios.INTLCOLOR = DRADEREX_SnglBios.INTLCOLOR2
+        DRADEREX_SnglBios.PHYSCOLR = DRADEREX_SnglBios.PHYSCOLR2
+        DRADEREX_SnglBios.EMOTCOLR = DRADEREX_SnglBios.EMOTCOLR2
+        DRADEREX_SnglBios.INTLCOLOR = DRADEREX_SnglBios.INTLCOLOR2
 
     End Sub
 
