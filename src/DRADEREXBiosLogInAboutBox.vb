@@ -4,7 +4,7 @@ Imports System.Reflection
 
 Public NotInheritable Class DRADEREXBiosLogInAboutBox
 
-    Private Sub AboutBox1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub DRADEREXBiosLogInAboutBox_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Set the title of the form.
         Dim applicationTitle As String
         ' An empty assembly title falls back to the assembly name without its extension.
@@ -21,7 +21,7 @@ Public NotInheritable Class DRADEREXBiosLogInAboutBox
         Me.LabelCompanyName.Text = My.Application.Info.CompanyName
     End Sub
 
-    Private Sub OKButton_Click(sender As Object, e As EventArgs) Handles AboutCloseButton.Click
+    Private Sub AboutCloseButton_Click(sender As Object, e As EventArgs) Handles AboutCloseButton.Click
         ' Esc also closes the dialog, since this button is the form's CancelButton.
         Me.Close()
     End Sub

@@ -58,7 +58,7 @@ Public Class DRADEREX_BiosFrwrd
     End Sub
 
 
-    Private Sub DRADEREX_BiosSDFrwrd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DRADEREX_BiosFrwrd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Closing first lets the Show that follows open a fresh instance of the chart form, so it
         ' redraws. Type 0 has nothing to close.
         CloseGraphic()

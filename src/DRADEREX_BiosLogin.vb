@@ -38,7 +38,7 @@ Public Class DRADEREX_BiosLogin
     End Sub
     Private Sub BiorhythmsLbl_TextChanged(sender As Object, e As EventArgs) Handles BiorhythmsLbl.TextChanged
     End Sub
-    Private Sub UsernameTextBox_TextChanged(sender As Object, e As EventArgs) Handles UsernameLogIn.TextChanged
+    Private Sub UsernameLogIn_TextChanged(sender As Object, e As EventArgs) Handles UsernameLogIn.TextChanged
     End Sub
     Private Sub DRADEREX_BioPassword_TextChanged(sender As Object, e As EventArgs) Handles DRADEREX_BioPassword.TextChanged
     End Sub

@@ -64,7 +64,7 @@ Public Class DRADEREX_BiosSelectFileName
 
     End Sub
 
-    Private Sub BiosBData_QUIT_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BiosBData_QUIT.Click
+    Private Sub BiosBData_QUIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BiosBData_QUIT.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
         DRADEREX_BiosWIN.Show()
         Me.Close()

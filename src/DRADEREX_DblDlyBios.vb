@@ -442,7 +442,7 @@ D22ISet:
         End Select
     End Sub
 
-    Private Sub DRADEREX_SDBioOthrDateBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_DDBioOthrDateBtn.Click
+    Private Sub DRADEREX_DDBioOthrDateBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_DDBioOthrDateBtn.Click
         DialogResult = System.Windows.Forms.DialogResult.Yes
 
         Select Case DRADEREX_BiosWIN.BiosFrwrdYN
@@ -566,7 +566,7 @@ D22ISet:
         MsgBox(" #1 ---THIS DblDly print BUTTON IS NOT YET PROGRAMMED!!! ")
     End Sub
 
-    Private Sub IntrpName2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_DD2BiosIntrpNme.TextChanged
+    Private Sub DRADEREX_DD2BiosIntrpNme_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_DD2BiosIntrpNme.TextChanged
 
     End Sub
 
@@ -610,6 +610,6 @@ D22ISet:
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EDlyComboRate.TextChanged
+    Private Sub EDlyComboRate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EDlyComboRate.TextChanged
     End Sub
 End Class

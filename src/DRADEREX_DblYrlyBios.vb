@@ -413,7 +413,7 @@ Public Class DRADEREX_DblYrlyBios
 
     End Sub
 
-    Private Sub PComboRate_TextChanged(sender As Object, e As EventArgs) Handles PYrComboRate.TextChanged
+    Private Sub PYrComboRate_TextChanged(sender As Object, e As EventArgs) Handles PYrComboRate.TextChanged
 
     End Sub
 
@@ -425,7 +425,7 @@ Public Class DRADEREX_DblYrlyBios
 
     End Sub
 
-    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles YrlyLabl.Click
+    Private Sub YrlyLabl_Click(sender As Object, e As EventArgs) Handles YrlyLabl.Click
 
     End Sub
 End Class

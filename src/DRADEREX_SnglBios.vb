@@ -605,7 +605,7 @@ Public Class DRADEREX_SnglBios
         DRADEREX_PickBios.Show()
         Me.Close()
     End Sub
-    Private Sub DRADEREX_BiorthmWindow_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub DRADEREX_SnglBios_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DRADEREX_BiosWIN.PEIInterpMssge()
         '//'  Dock the biorhythm panel to the biorhythm window
         SnglDayBioPicWin.Dock = DockStyle.Fill
