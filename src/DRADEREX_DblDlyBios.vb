@@ -516,8 +516,8 @@ D22ISet:
     End Sub
 
     ''' <summary>
-    ''' Paint runs after Load returns, so the live-day values and the counter reset below are in
-    ''' place before the first paint.
+    ''' Paint runs after Load returns, so the live-day values below are in place before the first
+    ''' paint, which starts its dates and counter from DRADEREX_BiosBackStep.
     ''' </summary>
     Private Sub DRADEREX_DblDlyBiosWndw_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DRADEREX_BiosWIN.PEIInterpMssge()
@@ -533,11 +533,9 @@ D22ISet:
                 DRADEREX_BiosWIN.IntrpDate1 = CDate(DRADEREX_BiosWIN.Intrpstrtdate.ToShortDateString)
                 DDBiosIntrpDate.Text = DRADEREX_BiosWIN.Intrpstrtdate.ToShortDateString
                 BiosDDMNTH = DRADEREX_BiosWIN.ChrtMNTH
-                DDChrtDay = DRADEREX_BiosWIN.DAYA
                 DRADEREX_SnglBios.BiosSDMNTH = DRADEREX_BiosWIN.MONTHA
                 DRADEREX_BiosWIN.ChrtMNTH = DRADEREX_BiosWIN.MONTHA
                 DRADEREX_BiosWIN.ChrtYear = DRADEREX_BiosWIN.YEARA
-                DDChrtYear = DRADEREX_BiosWIN.ChrtYear
                 DRADEREX_PickBios.IsLeapYear()
                 DRADEREX_SnglBios.MNTHNAME()
                 DDMONTHEND = DRADEREX_SnglBios.MONTHEND
@@ -545,8 +543,6 @@ D22ISet:
                 DRADEREX_BiosIntrpDateFrm.SDStartDate = CDate(DRADEREX_BiosWIN.IntrpDate1.ToShortDateString)
                 DDBiosIntrpDate.Text = DRADEREX_BiosWIN.IntrpDate1.ToShortDateString
                 BiosDDMNTH = DRADEREX_BiosWIN.IntrpDate1.Month
-                DDChrtDay = DRADEREX_BiosWIN.IntrpDate1.Day
-                DDChrtYear = DRADEREX_BiosWIN.IntrpDate1.Year
         End Select
         ' Back reads this date, so it must hold the start of the chart currently shown.
         DRADEREX_BiosWIN.DRADEREX_BiosBackStep = CDate(DRADEREX_BiosWIN.IntrpDate1.ToShortDateString)
@@ -559,7 +555,6 @@ D22ISet:
         DRADEREX_DblDlyBioPicWIN.Dock = DockStyle.Fill
         ' Call this once per instance, because each call attaches another Paint handler.
         DRADEREX_DblDlyBioMain()
-        DD10DayCountr = 0
     End Sub
 
     Private Sub DRADEREX_PrintDblDlyGrph_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DRADEREX_PrintDblDlyGrph.Click

@@ -513,8 +513,6 @@ Public Class DRADEREX_SnglBios
         BiosIntrpSDDate.Text = DRADEREX_BiosWIN.IntrpDate1.ToShortDateString
         '//'  Re-input of new date for interp
         '//'  Clear date reference for start/stop of interp
-        '//'  Set interp for single was done
-        SD10DayCountr = 0
         DRADEREX_PickBios.Show()
         Me.Close()
     End Sub
@@ -537,8 +535,6 @@ Public Class DRADEREX_SnglBios
     End Sub
     Private Sub DRADEREX_SDBioOthrDateBtn_Click(sender As Object, e As EventArgs) Handles DRADEREX_SDBioOthrDateBtn.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.Yes
-        '//' Set interp for single was done
-        SD10DayCountr = 0
         DRADEREX_BiosWIN.Bios2Type = 1
         '//'  Set forward other date flag
         DRADEREX_BiosWIN.DRADEREX_BiosFrwrd = 0
@@ -634,10 +630,6 @@ Public Class DRADEREX_SnglBios
         DRADEREX_BiosWIN.DRADEREX_BiosBackStep = DRADEREX_BiosWIN.IntrpDate1.ToShortDateString
         '//'  Get number days from birth to this date for A-P-I sets
         DRADEREX_BiosIntrpDateFrm.GETLIVEDAYS()
-        '//'  CONTROL STEP TO GET FORMULA AT 10DAY INTV
-        '//'  BEGINNING DATE, ETC.
-        '//'  Set interp for single was done
-        SD10DayCountr = 0
         DRADEREX_PickBios.IsLeapYear()
 
         DRADEREX_SnglBiosMain()
