@@ -136,8 +136,7 @@ Public Class DRADEREX_DblDlyBios
                     DRADEREX_BiosWIN.ChrtMNTH = DRADEREX_SnglBios.BiosSDMNTH
                     DRADEREX_BiosWIN.ChrtDay = DDChrtDay
                     DRADEREX_BiosWIN.ChrtYear = DDChrtYear
-                    ' Read month first, whatever the machine's date order.
-                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString, Globalization.CultureInfo.InvariantCulture)
+                    DRADEREX_BiosWIN.IntrpDate1 = New Date(DRADEREX_BiosWIN.ChrtYear, DRADEREX_BiosWIN.ChrtMNTH, DRADEREX_BiosWIN.ChrtDay)
 
                     Exit For
                 Case Else
@@ -498,7 +497,7 @@ D22ISet:
                         Case 0
                             DRADEREX_BiosWIN.ChrtDay = 1
                     End Select
-                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString, Globalization.CultureInfo.InvariantCulture)
+                    DRADEREX_BiosWIN.IntrpDate1 = New Date(DRADEREX_BiosWIN.ChrtYear, DRADEREX_BiosWIN.ChrtMNTH, DRADEREX_BiosWIN.ChrtDay)
 
             End Select
             DRADEREX_BiosWIN.DRADEREX_BiosBackStep = CDate(DRADEREX_BiosWIN.IntrpDate1.ToShortDateString)

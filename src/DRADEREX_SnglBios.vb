@@ -178,7 +178,7 @@ Public Class DRADEREX_SnglBios
                     DRADEREX_BiosWIN.ChrtDay = SDChrtDay
                     DRADEREX_BiosWIN.ChrtYear = SDChrtYear
                     '//'  Use last grph day as interp day for biorhythm interp
-                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString, Globalization.CultureInfo.InvariantCulture)
+                    DRADEREX_BiosWIN.IntrpDate1 = New Date(DRADEREX_BiosWIN.ChrtYear, DRADEREX_BiosWIN.ChrtMNTH, DRADEREX_BiosWIN.ChrtDay)
                     Exit For
                 Case Else
             End Select
@@ -580,7 +580,7 @@ Public Class DRADEREX_SnglBios
                             DRADEREX_BiosWIN.ChrtDay = 01
                     End Select
                     '//'  Use last grph day as interp day for biorhythm interp
-                    DRADEREX_BiosWIN.IntrpDate1 = Date.Parse(DRADEREX_BiosWIN.ChrtMNTH.ToString & "/" & DRADEREX_BiosWIN.ChrtDay.ToString & "/" & DRADEREX_BiosWIN.ChrtYear.ToString, Globalization.CultureInfo.InvariantCulture)
+                    DRADEREX_BiosWIN.IntrpDate1 = New Date(DRADEREX_BiosWIN.ChrtYear, DRADEREX_BiosWIN.ChrtMNTH, DRADEREX_BiosWIN.ChrtDay)
             End Select
             ' This is updated every pass, so the next Back press starts from the last date
             ' reached.
