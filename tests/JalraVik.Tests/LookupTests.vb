@@ -8,10 +8,15 @@ Public Class LookupTests
         Return Forms.DRADEREX_BiosSelectFileName.BiosNamesList.Items.Cast(Of String).ToList()
     End Function
 
-    ''' <summary>The lookup window's View all names, then OK on the given name.</summary>
-    Private Shared Sub ViewAllAndPick(line As String)
+    ''' <summary>The lookup window's View all names.</summary>
+    Private Shared Sub ViewAll()
         Forms.ChooseNmeLookup.Show()
         Ui.Click(Forms.ChooseNmeLookup, "ViewAllNmesBtn")
+    End Sub
+
+    ''' <summary>The lookup window's View all names, then OK on the given name.</summary>
+    Private Shared Sub ViewAllAndPick(line As String)
+        ViewAll()
         Dim pick = Forms.DRADEREX_BiosSelectFileName
         pick.BiosNamesList.SelectedItem = line
         Ui.Click(pick, "BiosBName_OK")
@@ -32,8 +37,7 @@ Public Class LookupTests
     Public Sub ViewAllNamesListsEveryNameOfTheFile()
         Ui.Run(Sub()
                    Flows.PassTheLicence()
-                   Forms.ChooseNmeLookup.Show()
-                   Ui.Click(Forms.ChooseNmeLookup, "ViewAllNmesBtn")
+                   ViewAll()
                    Dim names = IO.File.ReadAllLines("DRADEREX_CelebBiosDataFile.txt").Take(92)
                    Assert.Equal(names.OrderBy(Function(n) n, StringComparer.Ordinal), Listed().OrderBy(Function(n) n, StringComparer.Ordinal))
                    Assert.False(Forms.ChooseNmeLookup.Visible)
@@ -58,8 +62,7 @@ Public Class LookupTests
     Public Sub OkWaitsForAChoiceAndReadsTheDateMonthFirst()
         Ui.Run(Sub()
                    Flows.PassTheLicence()
-                   Forms.ChooseNmeLookup.Show()
-                   Ui.Click(Forms.ChooseNmeLookup, "ViewAllNmesBtn")
+                   ViewAll()
                    Ui.Click(Forms.DRADEREX_BiosSelectFileName, "BiosBName_OK")
                    Assert.Equal({"DRADEREX_BiosSelectFileName"}, Ui.Shown())
                    Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
@@ -77,9 +80,7 @@ Public Class LookupTests
                    Assert.Equal("CHRIS ROCK,  DOB:    2/7/1965", DRADEREX_BiosWIN.IntrpName1)
                    Assert.Equal(#2/7/1965#, DRADEREX_BiosWIN.BiosDOB1)
                    Assert.Equal({2, 7, 1965}, {DRADEREX_BiosWIN.MONTH1, DRADEREX_BiosWIN.DAY1, DRADEREX_BiosWIN.YEAR1})
-                   Dim startDate = Forms.DRADEREX_BiosIntrpDateFrm
-                   startDate.DRADEREXBiosIntrpStartDate.Value = #1/25/2024#
-                   Ui.Click(startDate, "DRADEREX_BiosIntrpDateOK_Bttn")
+                   Flows.ChooseStartDate(#1/25/2024#)
                    Forms.DRADEREX_BiosWIN.Show()
                    ViewAllAndPick("CLARENCE THOMAS,  DOB:    6/23/1948")
                    Assert.Equal("CLARENCE THOMAS,  DOB:    6/23/1948", DRADEREX_BiosWIN.IntrpName2)

@@ -28,8 +28,8 @@ Public Class StartTests
                    Dim about = Forms.DRADEREXBiosLogInAboutBox
                    Assert.True(about.Visible)
                    Assert.Equal("About JalraVik", about.Text)
-                   Assert.StartsWith("Version 1.0.0", Ui.Part(Of Label)(about, "LabelVersion").Text)
-                   Assert.Contains("Biorhythm charts", Ui.Part(Of TextBox)(about, "AboutBiosDescrptn").Text)
+                   Assert.StartsWith("Version 1.0.0", Ui.Text(about, "LabelVersion"))
+                   Assert.Contains("Biorhythm charts", Ui.Text(about, "AboutBiosDescrptn"))
                End Sub)
     End Sub
 
