@@ -163,6 +163,10 @@ Public Class ChartTests
                    Assert.Equal(1, Forms.DRADEREX_PickBios.IsLeapYear())
                    DRADEREX_BiosWIN.ChrtYear = 2023
                    Assert.Equal(0, Forms.DRADEREX_PickBios.IsLeapYear())
+                   DRADEREX_BiosWIN.ChrtYear = 1900
+                   Assert.Equal(0, Forms.DRADEREX_PickBios.IsLeapYear())
+                   DRADEREX_BiosWIN.ChrtYear = 2000
+                   Assert.Equal(1, Forms.DRADEREX_PickBios.IsLeapYear())
                End Sub)
     End Sub
 
